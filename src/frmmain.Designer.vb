@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmMain
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -998,4 +1014,119 @@ Partial Class FrmMain
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents 门诊收费UToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 划价收费ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 票据作废ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 欠ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 记帐查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 收费员交班ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 入库管理WToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 药品入库RToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 期初库存录入ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 入库查询CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 药品明细帐ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 按供药单位查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 零库存药品整理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 统计查询VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 日报月报ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 项目损耗ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 药品消耗ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 医生工作统计ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 查询销售记录ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 废票查询ToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 收费查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 废票查询ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 进销存一览ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 缺货有效期ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 待购药品统计ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 初始设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 病人信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 医生ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 科室信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 供药单位设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 单位资料ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 收费项目ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 项目类型ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 系统管理XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 数据备份BToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 数据整理TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 数据恢复ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 用户管理NToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 权限管理WToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmChangPW As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 系统选项ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 视图VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 工具栏TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 状态栏SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 控制面板MToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 窗口WToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 层叠ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 水平平铺ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 垂直平铺ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 排列图标ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 帮助YToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 使用帮助HToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 系统注册RToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 购买协议BToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 关于AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Tools As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbHJSF As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbYPRK As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbBRZL As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbSFXM As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbSFCX As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbRKCX As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbBak As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbHelp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tpTools As System.Windows.Forms.TabPage
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents btnOpction As System.Windows.Forms.Button
+    Friend WithEvents btnBak As System.Windows.Forms.Button
+    Friend WithEvents btnKS As System.Windows.Forms.Button
+    Friend WithEvents btnDoctor As System.Windows.Forms.Button
+    Friend WithEvents btnBRZL As System.Windows.Forms.Button
+    Friend WithEvents btnSFXM As System.Windows.Forms.Button
+    Friend WithEvents tpSF As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents btnRKCX As System.Windows.Forms.Button
+    Friend WithEvents btnYPRK As System.Windows.Forms.Button
+    Friend WithEvents btnSFJB As System.Windows.Forms.Button
+    Friend WithEvents btnJZSH As System.Windows.Forms.Button
+    Friend WithEvents btnSFCX As System.Windows.Forms.Button
+    Friend WithEvents btnHJ As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents stsZT As System.Windows.Forms.StatusStrip
+    Friend WithEvents tslIE As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tslName As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tslReg As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tslZT As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tslUnit As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tslTime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

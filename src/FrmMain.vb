@@ -1,0 +1,49 @@
+Public Class FrmMain
+
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        tslName.Text = "操作员：" + DataBase.Name
+        tslUnit.Text = DataBase.strUnit
+        If DataBase.regid Then
+            tslReg.Text = "已注册"
+        Else
+            tslReg.Text = "未注册"
+        End If
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        tslTime.Text = Now.ToString
+    End Sub
+
+    Private Sub 退出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出ToolStripMenuItem.Click, tsbExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 层叠ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 层叠ToolStripMenuItem.Click
+        Me.LayoutMdi(MdiLayout.Cascade)
+    End Sub
+
+    Private Sub 水平平铺ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 水平平铺ToolStripMenuItem.Click
+        Me.LayoutMdi(MdiLayout.TileHorizontal)
+    End Sub
+
+    Private Sub 垂直平铺ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 垂直平铺ToolStripMenuItem.Click
+        Me.LayoutMdi(MdiLayout.TileVertical)
+    End Sub
+
+    Private Sub 排列图标ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 排列图标ToolStripMenuItem.Click
+        Me.LayoutMdi(MdiLayout.ArrangeIcons)
+    End Sub
+
+    Private Sub 工具栏TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工具栏TToolStripMenuItem.Click
+        Tools.Visible = Not Tools.Visible
+    End Sub
+
+    Private Sub 状态栏SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 状态栏SToolStripMenuItem.Click
+        stsZT.Visible = Not stsZT.Visible
+    End Sub
+
+    Private Sub 控制面板MToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 控制面板MToolStripMenuItem.Click
+        TabControl1.Visible = Not TabControl1.Visible
+        Splitter1.Visible = TabControl1.Visible
+    End Sub
+End Class

@@ -1,0 +1,19 @@
+#!/bin/bash
+# Installs what the build and the tests need, builds, and runs the tests under Mono and Xvfb.
+set -e
+cd "$(dirname "$0")"
+pkgs="mono-runtime mono-devel libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil libmono-sqlite4.0-cil libgdiplus xvfb xauth sqlite3"
+if ! dpkg -s $pkgs >/dev/null 2>&1; then
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $pkgs >/dev/null
+fi
+./run.sh --prepare
+dotnet build tests/Tests.vbproj -nologo -v q
+runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+set +e
+xvfb-run -a mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow -parallel none | tee /tmp/xunit.$$.log
+rc=${PIPESTATUS[0]}
+line=$(grep 'Total: ' /tmp/xunit.$$.log | tail -1)
+n() { echo "$line" | sed -n "s/.*$1: \([0-9]*\).*/\1/p"; }
+echo "tests: $(( $(n Total) - $(n Failed) - $(n Errors) )) passed, $(( $(n Failed) + $(n Errors) )) failed"
+exit $rc
