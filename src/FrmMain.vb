@@ -46,4 +46,9 @@ Public Class FrmMain
         TabControl1.Visible = Not TabControl1.Visible
         Splitter1.Visible = TabControl1.Visible
     End Sub
+
+    Private Sub 系统选项ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统选项ToolStripMenuItem.Click, btnOpction.Click
+        Dim frm As New FrmOption
+        frm.ShowDialog()
+    End Sub
 End Class
