@@ -787,4 +787,398 @@ Partial Public Class DsPrint
 
     End Class
 
+    Public Class dtMLTJDataTable
+        Inherits Global.System.Data.DataTable
+
+        Friend 票据号Column, 项目名称Column, 项目规格Column, 单位Column, 批号Column, 数量Column, 进价Column, 销价Column, 进价金额Column, 售价金额Column, 毛利润Column, 收费员Column, 收费类型Column, 收费日期Column As Global.System.Data.DataColumn
+
+        Public Sub New()
+            Me.TableName = "dtMLTJ"
+            Me.InitClass()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            Me.票据号Column = MyBase.Columns("票据号")
+            Me.项目名称Column = MyBase.Columns("项目名称")
+            Me.项目规格Column = MyBase.Columns("项目规格")
+            Me.单位Column = MyBase.Columns("单位")
+            Me.批号Column = MyBase.Columns("批号")
+            Me.数量Column = MyBase.Columns("数量")
+            Me.进价Column = MyBase.Columns("进价")
+            Me.销价Column = MyBase.Columns("销价")
+            Me.进价金额Column = MyBase.Columns("进价金额")
+            Me.售价金额Column = MyBase.Columns("售价金额")
+            Me.毛利润Column = MyBase.Columns("毛利润")
+            Me.收费员Column = MyBase.Columns("收费员")
+            Me.收费类型Column = MyBase.Columns("收费类型")
+            Me.收费日期Column = MyBase.Columns("收费日期")
+        End Sub
+
+        Private Sub InitClass()
+            MyBase.Columns.Add("票据号", GetType(String))
+            MyBase.Columns.Add("项目名称", GetType(String))
+            MyBase.Columns.Add("项目规格", GetType(String))
+            MyBase.Columns.Add("单位", GetType(String))
+            MyBase.Columns.Add("批号", GetType(String))
+            MyBase.Columns.Add("数量", GetType(Decimal))
+            MyBase.Columns.Add("进价", GetType(Decimal))
+            MyBase.Columns.Add("销价", GetType(Decimal))
+            MyBase.Columns.Add("进价金额", GetType(Decimal))
+            MyBase.Columns.Add("售价金额", GetType(Decimal))
+            MyBase.Columns.Add("毛利润", GetType(Decimal))
+            MyBase.Columns.Add("收费员", GetType(String))
+            MyBase.Columns.Add("收费类型", GetType(String))
+            MyBase.Columns.Add("收费日期", GetType(Date))
+            Me.InitVars()
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dtMLTJRow(builder)
+        End Function
+    End Class
+
+    Public Class dsSFXMDataTable
+        Inherits Global.System.Data.DataTable
+
+        Friend 编号Column, 项目种类Column, 项目类型Column, 项目名称Column, 拼音码Column, 规格Column, 单位Column, 药品产地Column, 售价Column, 库存下限Column As Global.System.Data.DataColumn
+
+        Public Sub New()
+            Me.TableName = "dsSFXM"
+            Me.InitClass()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            Me.编号Column = MyBase.Columns("编号")
+            Me.项目种类Column = MyBase.Columns("项目种类")
+            Me.项目类型Column = MyBase.Columns("项目类型")
+            Me.项目名称Column = MyBase.Columns("项目名称")
+            Me.拼音码Column = MyBase.Columns("拼音码")
+            Me.规格Column = MyBase.Columns("规格")
+            Me.单位Column = MyBase.Columns("单位")
+            Me.药品产地Column = MyBase.Columns("药品产地")
+            Me.售价Column = MyBase.Columns("售价")
+            Me.库存下限Column = MyBase.Columns("库存下限")
+        End Sub
+
+        Private Sub InitClass()
+            MyBase.Columns.Add("编号", GetType(String))
+            MyBase.Columns.Add("项目种类", GetType(String))
+            MyBase.Columns.Add("项目类型", GetType(String))
+            MyBase.Columns.Add("项目名称", GetType(String))
+            MyBase.Columns.Add("拼音码", GetType(String))
+            MyBase.Columns.Add("规格", GetType(String))
+            MyBase.Columns.Add("单位", GetType(String))
+            MyBase.Columns.Add("药品产地", GetType(String))
+            MyBase.Columns.Add("售价", GetType(Decimal))
+            MyBase.Columns.Add("库存下限", GetType(Decimal))
+            Me.InitVars()
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dsSFXMRow(builder)
+        End Function
+    End Class
+
+    Public Class dtPTSFDataTable
+        Inherits Global.System.Data.DataTable
+
+        Friend 票据号Column, 病人姓名Column, 医生姓名Column, 项目名称Column, 项目规格Column, 单位Column, 数量Column, 单价Column, 小计Column, 总金额Column, 收费日期Column, 收费员Column As Global.System.Data.DataColumn
+
+        Public Sub New()
+            Me.TableName = "dtPTSF"
+            Me.InitClass()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            Me.票据号Column = MyBase.Columns("票据号")
+            Me.病人姓名Column = MyBase.Columns("病人姓名")
+            Me.医生姓名Column = MyBase.Columns("医生姓名")
+            Me.项目名称Column = MyBase.Columns("项目名称")
+            Me.项目规格Column = MyBase.Columns("项目规格")
+            Me.单位Column = MyBase.Columns("单位")
+            Me.数量Column = MyBase.Columns("数量")
+            Me.单价Column = MyBase.Columns("单价")
+            Me.小计Column = MyBase.Columns("小计")
+            Me.总金额Column = MyBase.Columns("总金额")
+            Me.收费日期Column = MyBase.Columns("收费日期")
+            Me.收费员Column = MyBase.Columns("收费员")
+        End Sub
+
+        Private Sub InitClass()
+            MyBase.Columns.Add("票据号", GetType(String))
+            MyBase.Columns.Add("病人姓名", GetType(String))
+            MyBase.Columns.Add("医生姓名", GetType(String))
+            MyBase.Columns.Add("项目名称", GetType(String))
+            MyBase.Columns.Add("项目规格", GetType(String))
+            MyBase.Columns.Add("单位", GetType(String))
+            MyBase.Columns.Add("数量", GetType(Decimal))
+            MyBase.Columns.Add("单价", GetType(Decimal))
+            MyBase.Columns.Add("小计", GetType(Decimal))
+            MyBase.Columns.Add("总金额", GetType(Decimal))
+            MyBase.Columns.Add("收费日期", GetType(Date))
+            MyBase.Columns.Add("收费员", GetType(String))
+            Me.InitVars()
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dtPTSFRow(builder)
+        End Function
+    End Class
+
+    Public Class dtSFTJDataTable
+        Inherits Global.System.Data.DataTable
+
+        Friend 票据号Column, 项目名称Column, 项目规格Column, 单位Column, 数量Column, 销价Column, 售价金额Column, 收费员Column, 收费类型Column, 收费日期Column As Global.System.Data.DataColumn
+
+        Public Sub New()
+            Me.TableName = "dtSFTJ"
+            Me.InitClass()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            Me.票据号Column = MyBase.Columns("票据号")
+            Me.项目名称Column = MyBase.Columns("项目名称")
+            Me.项目规格Column = MyBase.Columns("项目规格")
+            Me.单位Column = MyBase.Columns("单位")
+            Me.数量Column = MyBase.Columns("数量")
+            Me.销价Column = MyBase.Columns("销价")
+            Me.售价金额Column = MyBase.Columns("售价金额")
+            Me.收费员Column = MyBase.Columns("收费员")
+            Me.收费类型Column = MyBase.Columns("收费类型")
+            Me.收费日期Column = MyBase.Columns("收费日期")
+        End Sub
+
+        Private Sub InitClass()
+            MyBase.Columns.Add("票据号", GetType(String))
+            MyBase.Columns.Add("项目名称", GetType(String))
+            MyBase.Columns.Add("项目规格", GetType(String))
+            MyBase.Columns.Add("单位", GetType(String))
+            MyBase.Columns.Add("数量", GetType(Decimal))
+            MyBase.Columns.Add("销价", GetType(Decimal))
+            MyBase.Columns.Add("售价金额", GetType(Decimal))
+            MyBase.Columns.Add("收费员", GetType(String))
+            MyBase.Columns.Add("收费类型", GetType(String))
+            MyBase.Columns.Add("收费日期", GetType(String))
+            Me.InitVars()
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dtSFTJRow(builder)
+        End Function
+    End Class
+
+    Public Class dtYPRKDataTable
+        Inherits Global.System.Data.DataTable
+
+        Friend 名称Column, 规格Column, 单位Column, 批号Column, 产地Column, 有效期Column, 数量Column, 进价Column As Global.System.Data.DataColumn
+
+        Public Sub New()
+            Me.TableName = "dtYPRK"
+            Me.InitClass()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+            Me.名称Column = MyBase.Columns("名称")
+            Me.规格Column = MyBase.Columns("规格")
+            Me.单位Column = MyBase.Columns("单位")
+            Me.批号Column = MyBase.Columns("批号")
+            Me.产地Column = MyBase.Columns("产地")
+            Me.有效期Column = MyBase.Columns("有效期")
+            Me.数量Column = MyBase.Columns("数量")
+            Me.进价Column = MyBase.Columns("进价")
+        End Sub
+
+        Private Sub InitClass()
+            MyBase.Columns.Add("名称", GetType(String))
+            MyBase.Columns.Add("规格", GetType(String))
+            MyBase.Columns.Add("单位", GetType(String))
+            MyBase.Columns.Add("批号", GetType(String))
+            MyBase.Columns.Add("产地", GetType(String))
+            MyBase.Columns.Add("有效期", GetType(Date))
+            MyBase.Columns.Add("数量", GetType(Decimal))
+            MyBase.Columns.Add("进价", GetType(Decimal))
+            Me.InitVars()
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dtYPRKRow(builder)
+        End Function
+    End Class
+
+    Public Class 医生工作统计DataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            Me.TableName = "医生工作统计"
+            Me.InitClass()
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+        End Sub
+
+        Private Sub InitClass()
+            MyBase.Columns.Add("医生", GetType(String))
+            MyBase.Columns.Add("合计", GetType(Decimal))
+        End Sub
+    End Class
+
+    Public Class 销售明细Row
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class 销售统计Row
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
+    Public Class 销售明细RowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row As 销售明细Row
+
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As 销售明细Row, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
+    Public Class 销售统计RowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row As 销售统计Row
+
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As 销售统计Row, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
+    Public Class dtFPRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row As dtFPRow
+
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As dtFPRow, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
+    Public Class 分类发票RowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row As 分类发票Row
+
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As 分类发票Row, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
+    Public Class dtYPKCRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row As dtYPKCRow
+
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As dtYPKCRow, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
+    Public Class dtYXQRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row As dtYXQRow
+
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As dtYXQRow, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
+    Public Class dtDGYPRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row As dtDGYPRow
+
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As dtDGYPRow, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
+    Public Class dtRKTJRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row As dtRKTJRow
+
+        Public ReadOnly Property Action As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As dtRKTJRow, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
+    Public Delegate Sub 销售明细RowChangeEventHandler(ByVal sender As Object, ByVal e As 销售明细RowChangeEvent)
+
+    Public Delegate Sub 销售统计RowChangeEventHandler(ByVal sender As Object, ByVal e As 销售统计RowChangeEvent)
+
+    Public Delegate Sub dtFPRowChangeEventHandler(ByVal sender As Object, ByVal e As dtFPRowChangeEvent)
+
+    Public Delegate Sub 分类发票RowChangeEventHandler(ByVal sender As Object, ByVal e As 分类发票RowChangeEvent)
+
+    Public Delegate Sub dtYPKCRowChangeEventHandler(ByVal sender As Object, ByVal e As dtYPKCRowChangeEvent)
+
+    Public Delegate Sub dtYXQRowChangeEventHandler(ByVal sender As Object, ByVal e As dtYXQRowChangeEvent)
+
+    Public Delegate Sub dtDGYPRowChangeEventHandler(ByVal sender As Object, ByVal e As dtDGYPRowChangeEvent)
+
+    Public Delegate Sub dtRKTJRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRKTJRowChangeEvent)
 End Class

@@ -302,4 +302,61 @@ Partial Public Class dsUpdate
     Public Delegate Sub AA99RowChangeEventHandler(ByVal sender As Object, ByVal e As AA99RowChangeEvent)
 
     Public Delegate Sub MM27RowChangeEventHandler(ByVal sender As Object, ByVal e As MM27RowChangeEvent)
+
+    Public Class JLDataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            Me.TableName = "JL"
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+        End Sub
+    End Class
+
+    Public Class AA99DataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            Me.TableName = "AA99"
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+        End Sub
+    End Class
+
+    Public Class MM27DataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            Me.TableName = "MM27"
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            Me.TableName = table.TableName
+        End Sub
+
+        Friend Sub InitVars()
+        End Sub
+    End Class
+
+    Public Class JLRowChangeEvent
+        Inherits Global.System.EventArgs
+    End Class
+
+    Public Class AA99RowChangeEvent
+        Inherits Global.System.EventArgs
+    End Class
+
+    Public Class MM27RowChangeEvent
+        Inherits Global.System.EventArgs
+    End Class
 End Class
