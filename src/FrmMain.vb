@@ -47,6 +47,12 @@ Public Class FrmMain
         Splitter1.Visible = TabControl1.Visible
     End Sub
 
+    Private Sub 医生工作统计ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 医生工作统计ToolStripMenuItem.Click
+        Dim frm As New FrmYSTJ
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
     Private Sub 系统选项ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统选项ToolStripMenuItem.Click, btnOpction.Click
         Dim frm As New FrmOption
         frm.ShowDialog()
