@@ -34,6 +34,12 @@ Public Class FrmMain
         Me.LayoutMdi(MdiLayout.ArrangeIcons)
     End Sub
 
+    Private Sub 缺货有效期ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 缺货有效期ToolStripMenuItem.Click
+        Dim frm As New FrmYXQ
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
     Private Sub 工具栏TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工具栏TToolStripMenuItem.Click
         Tools.Visible = Not Tools.Visible
     End Sub
