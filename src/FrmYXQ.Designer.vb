@@ -116,7 +116,8 @@ Partial Class FrmYXQ
         '
         'dgvInfo
         '
-        Me.dgvInfo.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        ' Not AllCells: Mono's DataGridView then sizes a bound column before its cells exist, and throws.
+        Me.dgvInfo.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.None
         Me.dgvInfo.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvInfo.Location = New System.Drawing.Point(0, 90)

@@ -71,6 +71,7 @@ Namespace Global.Microsoft.Reporting.WinForms
                 Next
             Next
             page.Text = String.Join(vbCrLf, lines)
+            page.Select(0, 0)
         End Sub
     End Class
 End Namespace
