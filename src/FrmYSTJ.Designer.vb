@@ -131,7 +131,8 @@ Partial Class FrmYSTJ
         '
         'dgvInfo
         '
-        Me.dgvInfo.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
+        ' Not DisplayedCells: Mono's DataGridView then sizes a bound column before its cells exist, and throws.
+        Me.dgvInfo.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.None
         Me.dgvInfo.BackgroundColor = System.Drawing.SystemColors.Window
         Me.dgvInfo.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill

@@ -34,7 +34,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Worksheet
-        Friend ReadOnly Grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
+        Friend ReadOnly Grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .ColumnHeadersVisible = False}
 
         ''' <summary>The cell at row and column, counted from 1; the grid grows to hold it.</summary>
         Public ReadOnly Property Cells(ByVal row As Integer, ByVal column As Integer) As Range
