@@ -10,4 +10,5 @@ if [ ! -f "$key/values.xml" ]; then
   printf '<values>\n<value name="注册码" type="string"></value>\n</values>\n' > "$key/values.xml"
 fi
 [ "$1" = "--prepare" ] && exit 0
+export MONO_IOMAP=all
 exec mono src/bin/Debug/net48/MZSF.exe "$@"

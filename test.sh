@@ -10,6 +10,7 @@ fi
 ./run.sh --prepare
 dotnet build tests/Tests.vbproj -nologo -v q
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+export MONO_IOMAP=all
 set +e
 xvfb-run -a mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow -parallel none | tee /tmp/xunit.$$.log
 rc=${PIPESTATUS[0]}

@@ -4,7 +4,7 @@ Imports _启新_门诊收费系统.DataBase
 Partial Public Class FrmHJSF
     Inherits System.Windows.Forms.Form
 
-    Dim OleCon As OleDb.OleDbConnection
+    Dim OleCon As New OleDb.OleDbConnection(DataBase.oConn)
 
     Friend WithEvents tbXMPY As System.Windows.Forms.TextBox
     Friend WithEvents lblNo As System.Windows.Forms.Label
@@ -23,7 +23,7 @@ Partial Public Class FrmHJSF
     Friend WithEvents dgdgoodBR As System.Windows.Forms.DataGridView
     Friend WithEvents tsbJY As System.Windows.Forms.ToolStripButton
 
-    Private Sub tbNm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tbNm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbNm.KeyPress
         Try
             ' Only digits, '-', '.', Backspace and Enter get through; any other key beeps twice
             ' and is swallowed before it reaches the box.
@@ -217,17 +217,14 @@ Partial Public Class FrmHJSF
             End Try
         End If
     End Sub
-    Private Sub dgdgoodBR_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' The lookup grids act as drop-downs and hide as soon as they lose focus.
-        dgdgoodBR.Visible = False
-    End Sub
-    Private Sub dgdGoodXM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    ' The lookup grids act as drop-downs and hide as soon as they lose focus.
+    Private Sub dgdGoodXM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgdGoodXM.LostFocus
         dgdGoodXM.Visible = False
     End Sub
-    Private Sub dgdGoodYS_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgdGoodYS_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgdGoodYS.LostFocus
         dgdGoodYS.Visible = False
     End Sub
-    Private Sub cbbLX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub cbbLX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tscFS.KeyPress
         ' Enter fills the paid amount only while it is empty, so an amount already entered is
         ' kept.
         If e.KeyChar = ChrW(Keys.Enter) And Me.tbSS.Text.Trim = String.Empty Then
@@ -239,7 +236,7 @@ Partial Public Class FrmHJSF
             End If
         End If
     End Sub
-    Private Sub cbbLX_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbbLX_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscFS.SelectedIndexChanged
         If Me.tscFS.Text = "打折优惠" Then
             Me.tbSS.Text = Format(Double.Parse(InputBox("请输入优惠后金额：", "优惠打折")), "f")
         Else

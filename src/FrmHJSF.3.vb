@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Partial Public Class FrmHJSF
     Inherits System.Windows.Forms.Form
-    Private OleAda As OleDbDataAdapter
+    Private OleAda As New OleDbDataAdapter
     Private TJid As Integer
 
     Friend WithEvents tbDoctor As System.Windows.Forms.TextBox
@@ -12,7 +12,7 @@ Partial Public Class FrmHJSF
     ''' Saves the staged items in tb_temp as one receipt in tb_sf. Patient, doctor, at least one
     ''' item and a paid amount are required, and each check returns before anything is written.
     ''' </summary>
-    Private Sub btnBZ_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnBZ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbnSave.Click
         Dim YesNo As Boolean = True '检查是否录入收费
         If tbBRPY.Text.Trim = String.Empty Then
             MessageBox.Show("病人信息不能为空!", "启新软件", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -221,6 +221,7 @@ Partial Public Class FrmHJSF
         '最后一步，清空中间表.........
         '然后重新加载临时表
 
+        If chkYY.Checked Then PlaySound(tbSS.Text)
         Clear()
         Loads()
 
@@ -287,7 +288,8 @@ Partial Public Class FrmHJSF
                     drxm("大写") = conversion.ConvertToCapsString(dsShow.Tables(0).Rows(i).Item("实收金额"))
                     dtxm.Rows.Add(drxm)
                 Next
-
+                Dim frm As New FrmBZFP(dtxm)
+                frm.Show()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -298,7 +300,7 @@ Partial Public Class FrmHJSF
     ''' <summary>
     ''' Rebuilds the invoice of the last saved receipt and opens it in FrmFLFP.
     ''' </summary>
-    Private Sub btnCXDY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCXDY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbnReturn.Click
         If MessageBox.Show("是否重新打印发票?", "打印", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
             Dim dtShow As New DataTable
             Dim dsShow As New DataSet
@@ -371,7 +373,7 @@ Partial Public Class FrmHJSF
         End Using
     End Function
 
-    Private Sub dgdGoodInfo_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs)
+    Private Sub dgdGoodInfo_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
         ' Row index 0 is drawn as "1", offset 15 and 4 pixels from the row's top-left corner.
         Dim strRowNumber As String = (e.RowIndex + 1.ToString(System.Globalization.CultureInfo.CurrentUICulture))
 
@@ -385,13 +387,13 @@ Partial Public Class FrmHJSF
     ''' Picks a patient from the search grid. When chkCF is checked, it offers to reload the items
     ''' of that patient's latest receipt into the staging table.
     ''' </summary>
-    Private Sub dgdgoodBR_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgdgoodBR_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdgoodBR.CellDoubleClick
         Try
 
             Dim j As Integer = dgdgoodBR.CurrentCell.RowIndex
-            ' The last grid row is never read. The grid row index is used directly as the position
-            ' in dv, so both must share one order.
-            If j < dgdgoodBR.Rows.Count - 1 Then
+            ' The grid row index is used directly as the position in dv, so both must share one
+            ' order.
+            If j < dgdgoodBR.Rows.Count Then
                 tbBRID.Text = CType(dv(j).Item("编码"), String)
                 tbBRPY.Text = CType(dv(j).Item("姓名"), String)
                 dgdgoodBR.Visible = False

@@ -3,27 +3,10 @@ Partial Public Class FrmHJSF
 
     Friend WithEvents tbKS As System.Windows.Forms.TextBox
 
-    ''' <summary>
-    ''' Parameters are bound by position, not by name: each value fills the next "?" in order, so
-    ''' values must be passed in placeholder order. Fill opens OleCon itself when it is closed and
-    ''' closes it again, but leaves an already open connection open, so this can be called inside
-    ''' the Open/Close blocks below.
-    ''' </summary>
-    Private Function SelectOle(ByVal sql As String, ByVal ParamArray values() As Object) As DataView
-        Using da As New OleDb.OleDbDataAdapter(sql, OleCon)
-            For Each v As Object In values
-                da.SelectCommand.Parameters.AddWithValue("?", v)
-            Next
-            Dim dt As New DataTable
-            da.Fill(dt)
-            Return dt.DefaultView
-        End Using
-    End Function
-
-    Private Sub dgdgoodBR_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub dgdgoodBR_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdgoodBR.KeyPress
         Try
-            Dim i As Integer = dgdgoodBR.CurrentCell.RowIndex - 1
-            If e.KeyChar = Chr(13) And (i < dgdgoodBR.Rows.Count - 1) Then
+            Dim i As Integer = EnterRow
+            If e.KeyChar = Chr(13) And (i < dgdgoodBR.Rows.Count) Then
                 tbBRID.Text = dv(i)("编码")
                 tbBRPY.Text = dv(i)("姓名")
                 dgdgoodBR.Visible = False
@@ -34,7 +17,7 @@ Partial Public Class FrmHJSF
                     ' An aggregate always returns exactly one row, so dv_(0) exists even for a new
                     ' patient. With no earlier bill the max is DBNull, which the next check uses
                     ' to skip the import.
-                    dv_ = SelectOle("select max(票据号) as 票据号 from tb_sf where 病人ID=? and 病人姓名=?", tbBRID.Text.Trim, tbBRPY.Text.Trim)
+                    dv_ = SelectView("select max(票据号) as 票据号 from tb_sf where 病人ID=? and 病人姓名=?", tbBRID.Text.Trim, tbBRPY.Text.Trim)
                     If dv_(0)("票据号") IsNot DBNull.Value Then
                         If MessageBox.Show("存在此病人就诊信息，是否导入？", "病人信息", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                             ' The temp list is emptied before importing, so the last bill replaces
@@ -49,7 +32,7 @@ Partial Public Class FrmHJSF
                             ' paths call ds.Clear, which only removes their rows.
                             ds.Tables.Clear()
                             Dim dv1 As New DataView
-                            dv1 = SelectOle("select * from tb_sf where 病人id=? and 病人姓名=? and 票据号=?", tbBRID.Text.Trim, tbBRPY.Text.Trim, dv_(0)("票据号").ToString)
+                            dv1 = SelectView("select * from tb_sf where 病人id=? and 病人姓名=? and 票据号=?", tbBRID.Text.Trim, tbBRPY.Text.Trim, dv_(0)("票据号").ToString)
                             Dim dv2 As New DataView
                             For i = 0 To dv1.Count - 1
                                 ' Kind 1 lines are re-checked against current stock for the same
@@ -58,7 +41,7 @@ Partial Public Class FrmHJSF
                                 ' Lines with no stock row or too little stock are dropped after a
                                 ' message.
                                 If dv1(i)("项目种类") = 1 Then
-                                    dv2 = SelectOle("select 库存数量 from tb_kc where 药品编码=? and 批号=? and 进价=?", dv1(i)("项目id").ToString, dv1(i)("批号").ToString, dv1(i)("进价"))
+                                    dv2 = SelectView("select 库存数量 from tb_kc where 药品编码=? and 批号=? and 进价=?", dv1(i)("项目id").ToString, dv1(i)("批号").ToString, dv1(i)("进价"))
                                     If dv2.Count > 0 Then
                                         If dv1(i)("数量") <= dv2(0)("库存数量") Then
                                             ' OLE DB ignores the "@id"-style names; the eleven
@@ -138,7 +121,7 @@ Partial Public Class FrmHJSF
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub dgdGoodYS_CellDoubleClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgdGoodYS_CellDoubleClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdGoodYS.CellDoubleClick
         Try
             Dim i As Integer = dgdGoodYS.CurrentCell.RowIndex
             tbDoctor.Text = dv(i)("姓名")
@@ -149,8 +132,8 @@ Partial Public Class FrmHJSF
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub dgdGoodYS_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        Dim i As Integer = dgdGoodYS.CurrentCell.RowIndex - 1
+    Private Sub dgdGoodYS_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdGoodYS.KeyPress
+        Dim i As Integer = EnterRow
         If e.KeyChar = Chr(13) And (i < dgdGoodYS.Rows.Count) Then
             tbDoctor.Text = dv(i)("姓名")
             tbKS.Text = dv(i)("科室")
@@ -158,7 +141,7 @@ Partial Public Class FrmHJSF
             tbXMPY.Focus()
         End If
     End Sub
-    Private Sub tsmDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsmDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmDel.Click, tsbDel.Click, dgvInfo.CellDoubleClick
         If dgvInfo.Rows.Count > 1 Then
             Dim i As Integer = 0
             i = dgvInfo.CurrentCell.RowIndex
@@ -208,7 +191,7 @@ Partial Public Class FrmHJSF
     ''' Empties the whole temp list after confirmation. btnAllDel and tbnClear route here, so they
     ''' share the same prompt.
     ''' </summary>
-    Private Sub tsmAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsmAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmAll.Click
         If dgvInfo.Rows.Count > 1 Then
             Try
                 Dim da As New OleDb.OleDbDataAdapter
@@ -241,13 +224,13 @@ Partial Public Class FrmHJSF
             End Try
         End If
     End Sub
-    Private Sub tsmSX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsmSX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSX.Click
         BindDg()
     End Sub
-    Private Sub btnAllDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAllDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClear.Click
         tsmAll_Click(Nothing, Nothing)
     End Sub
-    Private Sub chkJG_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkJG_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkJG.CheckedChanged
         Try
             Dim strSC As String
             ' The setting is written as soon as the box changes, as '1' or '0' in tb_system under
@@ -275,7 +258,7 @@ Partial Public Class FrmHJSF
     ''' positions are not checked, so text like "1.2.3" still reaches the parsing below, which then
     ''' throws and ends in the message box with nothing inserted.
     ''' </summary>
-    Private Sub tbPrice_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tbPrice_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbPrice.KeyPress
         Try
             If e.KeyChar <> Chr(8) Then
                 If e.KeyChar <> Chr(13) Then
@@ -307,7 +290,7 @@ Partial Public Class FrmHJSF
                     Dim dv_ As New DataView
                     ' The stock row is found by type, code, batch and cost price, the same key the
                     ' prescription import uses.
-                    dv_ = SelectOle("select * from tb_kc where 项目类型=? and 药品编码=? and 批号=? and 进价=?", Convert.ToDouble(tbLX.Text.Trim), tbID.Text.Trim, tbPH.Text.Trim, Convert.ToDouble(tbJJ.Text.Trim))
+                    dv_ = SelectView("select * from tb_kc where 项目类型=? and 药品编码=? and 批号=? and 进价=?", Convert.ToDouble(tbLX.Text.Trim), tbID.Text.Trim, tbPH.Text.Trim, Convert.ToDouble(tbJJ.Text.Trim))
                     Dim l_Surplus As Double
                     Dim l_Store As Double
                     Dim l_Buytot As Double
@@ -408,7 +391,7 @@ Partial Public Class FrmHJSF
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub btnYS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnYS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYS.Click
         Try
             ' LIKE '%' matches every non-null 拼音码, so all doctors with a pinyin code are listed
             ' and those with a null code are left out.
@@ -461,7 +444,7 @@ Partial Public Class FrmHJSF
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub chkYY_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkYY_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkYY.CheckedChanged
         Try
             Dim strSC As String
             ' Stores the voice setting the same way, as '1' or '0' under 语音播报.
@@ -481,7 +464,7 @@ Partial Public Class FrmHJSF
             OleCon.Close()
         End Try
     End Sub
-    Private Sub chkCF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkCF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCF.CheckedChanged
         Try
             Dim strSC As String
             If chkCF.Checked = True Then
@@ -503,17 +486,14 @@ Partial Public Class FrmHJSF
     ''' <summary>
     ''' Popup lists hide as soon as they lose focus, so a pick must happen while the grid has focus.
     ''' </summary>
-    Private Sub dgdgoodBR_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgdgoodBR_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgdgoodBR.LostFocus
         Try
             dgdgoodBR.Visible = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub dgdGoodYS_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs)
-        dgdGoodYS.Visible = False
-    End Sub
-    Private Sub tsbPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPhoto.Click
         Try
             ' As with the doctor list, LIKE '%' lists every patient with a non-null 拼音码, here in
             ' 编码 order.
@@ -527,27 +507,27 @@ Partial Public Class FrmHJSF
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub tsbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExit.Click
         Me.Close()
     End Sub
-    Private Sub tbnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbnClose.Click, tsbClose.Click
         Me.Close()
     End Sub
     ''' <summary>
     ''' After either click exactly one mode button is checked. The mode decides whether item lookup
     ''' and Enter in the price box work on stocked drugs or on services.
     ''' </summary>
-    Private Sub tsbYP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbYP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbYP.Click
         tsbYP.Checked = True
         tsbJY.Checked = False
         tbXMPY.Focus()
     End Sub
-    Private Sub tsbJY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbJY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbJY.Click
         tsbYP.Checked = False
         tsbJY.Checked = True
         tbXMPY.Focus()
     End Sub
-    Private Sub tbnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbnClear.Click
         tsmAll_Click(Nothing, Nothing)
     End Sub
 End Class

@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmHJSF
     Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -221,7 +234,9 @@ Partial Class FrmHJSF
         '
         'dgdGoodXM
         '
-        Me.dgdGoodXM.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        ' Mono throws painting a grid bound under AllCells: Fill, as the other lists.
+        Me.dgdGoodXM.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dgdGoodXM.AllowUserToAddRows = False
         Me.dgdGoodXM.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgdGoodXM.Location = New System.Drawing.Point(227, 71)
         Me.dgdGoodXM.Name = "dgdGoodXM"
@@ -556,6 +571,7 @@ Partial Class FrmHJSF
         'dgdGoodYS
         '
         Me.dgdGoodYS.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dgdGoodYS.AllowUserToAddRows = False
         Me.dgdGoodYS.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgdGoodYS.Location = New System.Drawing.Point(42, 71)
         Me.dgdGoodYS.Name = "dgdGoodYS"
@@ -569,6 +585,7 @@ Partial Class FrmHJSF
         'dgdgoodBR
         '
         Me.dgdgoodBR.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dgdgoodBR.AllowUserToAddRows = False
         Me.dgdgoodBR.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgdgoodBR.Location = New System.Drawing.Point(42, 22)
         Me.dgdgoodBR.Name = "dgdgoodBR"
@@ -596,6 +613,8 @@ Partial Class FrmHJSF
         '
         'tsbName
         '
+        ' Mono lays a ToolStripTextBox out at its text box's preferred width, 0 when empty.
+        Me.tsbName.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.tsbName.Name = "tsbName"
         Me.tsbName.Size = New System.Drawing.Size(100, 25)
         '
@@ -942,6 +961,7 @@ Partial Class FrmHJSF
         Me.Controls.Add(Me.tbBRPY)
         Me.Controls.Add(Me.ToolStrip2)
         Me.Controls.Add(Me.ToolStrip1)
+        Me.KeyPreview = True
         Me.Name = "FrmHJSF"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "门诊划价收费"
@@ -969,4 +989,61 @@ Partial Class FrmHJSF
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnYS As System.Windows.Forms.Button
+    Friend WithEvents cmsDel As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents lblDate As System.Windows.Forms.Label
+    Friend WithEvents lblDoctorPY As System.Windows.Forms.Label
+    Friend WithEvents lblGG As System.Windows.Forms.Label
+    Friend WithEvents lblKS As System.Windows.Forms.Label
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents lblNm As System.Windows.Forms.Label
+    Friend WithEvents lblNmn As System.Windows.Forms.Label
+    Friend WithEvents lblPrice As System.Windows.Forms.Label
+    Friend WithEvents lblXMPY As System.Windows.Forms.Label
+    Friend WithEvents lblYS As System.Windows.Forms.Label
+    Friend WithEvents tbDQKC As System.Windows.Forms.TextBox
+    Friend WithEvents tbnClear As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbnClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbnReturn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbnSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbName As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tlbTitle As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsbClear As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsbDel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbPhoto As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsmAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmDel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSX As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tss1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents txtYXQ As System.Windows.Forms.TextBox
+    Friend WithEvents txtZK As System.Windows.Forms.TextBox
 End Class

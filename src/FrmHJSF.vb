@@ -5,7 +5,7 @@ Partial Public Class FrmHJSF
     Inherits System.Windows.Forms.Form
 
     Public Shared blnMX As Boolean
-    Private db As DataBase                                                          '定义DataBase类型变量db
+    Private db As New DataBase                                                      '定义DataBase类型变量db
     Private dv As DataView                                                          '定义DataView类型变量dv
     Private ds As DataSet                                                           '定义DataSet类型ds全局变量
 
@@ -306,7 +306,7 @@ Partial Public Class FrmHJSF
 
 #Region "初始化窗体"
 
-    Private Sub FrmHJSF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmHJSF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             BindDg()
             Loads()
@@ -394,5 +394,101 @@ Partial Public Class FrmHJSF
 
     End Sub
 #End Region
+
+    '把中间表tb_temp的收费明细绑定到dgvInfo
+    Private Sub BindDg()
+        ds = New DataSet
+        OleAda.SelectCommand = New OleDb.OleDbCommand("select * from tb_temp", OleCon)
+        OleAda.Fill(ds)
+        Me.dgvInfo.DataSource = ds.Tables(0)
+    End Sub
+
+    '显示下一张票据号：收费表中最大票据号加1
+    Private Sub Loads()
+        Dim dvNo As DataView = db.RunSelectOle("select max(票据号) as 票据号 from tb_sf")
+        If dvNo(0)("票据号") Is DBNull.Value Then
+            Me.lblNo.Text = "1"
+        Else
+            Me.lblNo.Text = dvNo(0)("票据号") + 1
+        End If
+    End Sub
+
+    '清空项目录入框
+    Private Sub Clear()
+        For Each tb As TextBox In New TextBox() {tbID, tbZL, tbLX, tbXMPY, tbGG, tbUnit, tbPH, tbJJ, tbPrice, tbSum, tbDQKC, txtYXQ}
+            tb.Text = ""
+        Next
+        tbNm.Text = ""
+        tbXMPY.Focus()
+    End Sub
+
+    '收费后清空病人和医生
+    Private Sub HY()
+        tbBRID.Text = ""
+        tbBRPY.Text = ""
+        tbDoctor.Text = ""
+        tbKS.Text = ""
+        tbBRPY.Focus()
+    End Sub
+
+    '拼音码框回车打开病人、医生、项目列表
+    Private Sub tbPY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbBRPY.KeyPress, tbDoctor.KeyPress, tbXMPY.KeyPress
+        If e.KeyChar = Chr(13) Then
+            If sender Is tbBRPY Then tsbPhoto_Click(Nothing, Nothing)
+            If sender Is tbDoctor Then btnYS_Click(Nothing, Nothing)
+            If sender Is tbXMPY Then btnXM_Click(Nothing, Nothing)
+        End If
+    End Sub
+
+    '选中项目：药品取自tb_kc，检查项目取自tb_yp
+    Private Sub dgdGoodXM_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdGoodXM.CellDoubleClick
+        XMPick(dgdGoodXM.CurrentCell.RowIndex)
+    End Sub
+    Private Sub dgdGoodXM_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdGoodXM.KeyPress
+        If e.KeyChar = Chr(13) Then XMPick(EnterRow)
+    End Sub
+    Private Sub XMPick(ByVal i As Integer)
+        Try
+            If i < 0 Or i >= dv.Count Then Exit Sub
+            Clear()
+            If tsbYP.Checked Then
+                tbID.Text = dv(i)("药品编码").ToString
+                tbXMPY.Text = dv(i)("药品名称").ToString
+                tbPH.Text = dv(i)("批号").ToString
+                tbJJ.Text = dv(i)("进价").ToString
+                tbDQKC.Text = dv(i)("库存数量").ToString
+                txtYXQ.Text = String.Format("{0:d}", dv(i)("有效期"))
+            Else
+                tbID.Text = dv(i)("编号").ToString
+                tbXMPY.Text = dv(i)("项目名称").ToString
+            End If
+            tbZL.Text = dv(i)("项目种类").ToString
+            tbLX.Text = dv(i)("项目类型").ToString
+            tbGG.Text = dv(i)("规格").ToString
+            tbUnit.Text = dv(i)("单位").ToString
+            tbPrice.Text = dv(i)("售价").ToString
+            dgdGoodXM.Visible = False
+            tbNm.Focus()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    '回车选取：记下按键时所在行（表格随后会移到下一行）
+    Private EnterRow As Integer
+    Private Sub dgdGood_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgdgoodBR.KeyDown, dgdGoodYS.KeyDown, dgdGoodXM.KeyDown
+        If e.KeyCode = Keys.Enter Then EnterRow = CType(sender, DataGridView).CurrentCell.RowIndex
+    End Sub
+
+    '快捷键：按钮上标出的F2、F6、F9、F10、F12
+    Private Sub FrmHJSF_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.F2 : tsbYP.PerformClick()
+            Case Keys.F6 : tsbJY.PerformClick()
+            Case Keys.F9 : tbnSave.PerformClick()
+            Case Keys.F10 : tbnReturn.PerformClick()
+            Case Keys.F12 : tbnClose.PerformClick()
+        End Select
+    End Sub
 
 End Class  '******类结束******

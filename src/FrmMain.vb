@@ -14,6 +14,12 @@ Public Class FrmMain
         tslTime.Text = Now.ToString
     End Sub
 
+    Private Sub 划价收费ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 划价收费ToolStripMenuItem.Click, tsbHJSF.Click, btnHJ.Click
+        Dim frm As New FrmHJSF
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
     Private Sub 退出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出ToolStripMenuItem.Click, tsbExit.Click
         Me.Close()
     End Sub

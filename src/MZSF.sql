@@ -35,6 +35,7 @@ CREATE TABLE tb_brzl (
 );
 CREATE TABLE tb_kc (
     [药品编码] TEXT,
+    [项目种类] INTEGER DEFAULT 1,
     [项目类型] INTEGER,
     [药品名称] TEXT,
     [助记码] TEXT,
@@ -53,6 +54,7 @@ CREATE TABLE tb_kc (
 CREATE TABLE tb_yp (
     [编号] TEXT,
     [项目种类] INTEGER,
+    [项目类型] INTEGER,
     [项目名称] TEXT,
     [拼音码] TEXT,
     [规格] TEXT,

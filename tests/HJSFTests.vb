@@ -1,0 +1,138 @@
+Imports System.Linq
+Imports System.Reflection
+
+' 划价收费 (FrmHJSF): a patient, a doctor, two drugs in stock and a service item.
+Public Class HJSFTests
+    Private Shared ReadOnly Seed() As String = {
+        "INSERT INTO tb_xmzl (zl) VALUES ('药品'),('检查项目')",
+        "INSERT INTO tb_yplx (lx) VALUES ('西药费'),('检查费')",
+        "INSERT INTO tb_brzl VALUES ('B001','张三','zs','35','男','','')",
+        "INSERT INTO tb_doctor ([姓名],[拼音码],[性别],[科室]) VALUES ('李医生','lys','男','内科')",
+        "INSERT INTO tb_kc ([药品编码],[项目种类],[项目类型],[药品名称],[助记码],[批号],[进价],[售价],[库存数量]) VALUES ('Y001',1,1,'阿莫西林胶囊','amxl','P1',8,12.5,100),('Y002',1,1,'布洛芬片','blf','P2',3,5,10)",
+        "INSERT INTO tb_yp ([编号],[项目种类],[项目类型],[项目名称],[拼音码],[售价]) VALUES ('J001',2,2,'血常规','xcg',20)"}
+
+    ' Raises a control's event as the user's key or double-click does.
+    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Private Shared Sub Enter(ByVal c As Control)
+        Raise(c, "OnKeyPress", New KeyPressEventArgs(Chr(13)))
+    End Sub
+
+    Private Shared Sub Pick(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, row))
+    End Sub
+
+    ' Enter in the item box lists the items; a pick and a quantity with Enter stage the line.
+    Private Shared Sub Stage(ByVal f As FrmHJSF, ByVal row As Integer, ByVal quantity As String)
+        Enter(f.tbXMPY)
+        Pick(f.dgdGoodXM, row)
+        f.tbNm.Text = quantity
+        Enter(f.tbNm)
+    End Sub
+
+    ' Runs act on FrmHJSF opened on its own, as the main window opens it.
+    Private Shared Sub OnForm(ByVal act As Action(Of FrmHJSF))
+        Ui.WhenShown(Of FrmHJSF)(Sub(f)
+                                     act(f)
+                                     f.Close()
+                                 End Sub)
+        Application.Run(New FrmHJSF)
+    End Sub
+
+    <Fact>
+    Public Sub ABillOfTwoDrugsAndAServiceIsSavedAsOneReceiptTakenOffStockAndPrintedInCapitals()
+        Dim file As String = Ui.NewDatabase(Seed)
+        Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.Yes)
+        Dim invoice As String = Nothing, nextNo As String = Nothing
+        DataBase.Name = "admin"
+        Ui.WhenShown(Of FrmMain)(Sub(m) m.划价收费ToolStripMenuItem.PerformClick())
+        Ui.WhenShown(Of FrmHJSF)(Sub(f)
+                                     Enter(f.tbBRPY)
+                                     Pick(f.dgdgoodBR, 0)
+                                     Enter(f.tbDoctor)
+                                     Pick(f.dgdGoodYS, 0)
+                                     Stage(f, 0, "2")
+                                     Stage(f, 1, "3")
+                                     f.tsbJY.PerformClick()
+                                     Stage(f, 0, "1")
+                                     Assert.Equal("60.00", f.tbHJ.Text)
+                                     f.tbnSave.PerformClick()
+                                     nextNo = f.lblNo.Text
+                                     Dim fp As FrmBZFP = Application.OpenForms.OfType(Of FrmBZFP).Single()
+                                     invoice = fp.ReportViewer1.Controls(0).Text
+                                     fp.Close()
+                                     f.MdiParent.Close()
+                                 End Sub)
+        Application.Run(New FrmMain)
+        Assert.Equal({"收费成功，是否打印发票?"}, messages)
+        Assert.Equal(3L, Ui.Scalar(file, "SELECT count(*) FROM tb_sf WHERE 票据号=1 AND 病人姓名='张三' AND 医生姓名='李医生' AND 实收金额=60"))
+        Assert.Equal(98.0, Ui.Scalar(file, "SELECT 库存数量 FROM tb_kc WHERE 药品编码='Y001'"))
+        Assert.Equal(7.0, Ui.Scalar(file, "SELECT 库存数量 FROM tb_kc WHERE 药品编码='Y002'"))
+        Assert.Equal(0L, Ui.Scalar(file, "SELECT count(*) FROM tb_temp"))
+        Assert.Equal("2", nextNo)
+        Assert.Contains("陆拾元整", invoice)
+    End Sub
+
+    <Fact>
+    Public Sub AQuantityAboveTheStockIsRefusedAndTheWholeStockIsNot()
+        Dim file As String = Ui.NewDatabase(Seed)
+        Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.OK)
+        OnForm(Sub(f)
+                   Stage(f, 1, "11")
+                   Stage(f, 1, "10")
+               End Sub)
+        Assert.Equal({"当前药品库存不足，不能收费!"}, messages)
+        Assert.Equal(10.0, Ui.Scalar(file, "SELECT sum(数量) FROM tb_temp"))
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickingALineDeletesThatLineOnlyAndTheTotalFollows()
+        Dim file As String = Ui.NewDatabase(Seed)
+        Ui.AnswerMessages(DialogResult.Yes)
+        Dim total As String = Nothing
+        OnForm(Sub(f)
+                   Stage(f, 0, "2")
+                   Stage(f, 1, "3")
+                   Pick(f.dgvInfo, 0)
+                   total = f.tbHJ.Text
+               End Sub)
+        Assert.Equal("Y002", Ui.Scalar(file, "SELECT group_concat(id) FROM tb_temp"))
+        Assert.Equal("15.00", total)
+    End Sub
+
+    <Fact>
+    Public Sub PickingAPatientWithABillOffersItsLinesWhenPrescriptionImportIsOn()
+        Dim file As String = Ui.NewDatabase(Seed.Concat({
+            "UPDATE tb_system SET 内容='1' WHERE 项目='处方导入'",
+            "INSERT INTO tb_sf (票据号,病人id,病人姓名,医生姓名,项目种类,项目类型,项目ID,项目名称,批号,数量,进价,销价,单项累计) VALUES " +
+            "(1,'B001','张三','李医生',1,1,'Y001','阿莫西林胶囊','P1',2,8,12.5,25),(1,'B001','张三','李医生',1,1,'Y002','布洛芬片','P2',11,3,5,55),(1,'B001','张三','李医生',2,2,'J001','血常规','无',1,0,20,20)"}).ToArray())
+        Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.Yes)
+        Dim doctor As String = Nothing, total As String = Nothing
+        OnForm(Sub(f)
+                   Enter(f.tbBRPY)
+                   Pick(f.dgdgoodBR, 0)
+                   doctor = f.tbDoctor.Text
+                   total = f.tbHJ.Text
+               End Sub)
+        Assert.Equal({"存在此病人就诊信息，是否导入？", "'布洛芬片' 库存不足，已自动删除!"}, messages)
+        Assert.Equal("Y001,J001", Ui.Scalar(file, "SELECT group_concat(id) FROM tb_temp"))
+        Assert.Equal("李医生", doctor)
+        Assert.Equal("45.00", total)
+    End Sub
+
+    <Fact>
+    Public Sub AmountsAreWrittenInCapitalsWithTheFinancialZeroRules()
+        Assert.Equal("壹佰贰拾叁元肆角伍分", conversion.ConvertToCapsString(123.45D))
+        Assert.Equal("壹佰元整", conversion.ConvertToCapsString(100D))
+        Assert.Equal("伍角", conversion.ConvertToCapsString(0.5D))
+        Assert.Equal("伍分", conversion.ConvertToCapsString(0.05D))
+        Assert.Equal("壹仟零伍元零伍分", conversion.ConvertToCapsString(1005.05D))
+        Assert.Equal("壹拾万零伍佰元整", conversion.ConvertToCapsString(100500D))
+        Assert.Equal("贰拾万叁仟元整", conversion.ConvertToCapsString(203000D))
+        Assert.Equal("壹亿零壹元整", conversion.ConvertToCapsString(100000001D))
+        Assert.Equal("零元整", conversion.ConvertToCapsString(0D))
+    End Sub
+End Class
