@@ -40,6 +40,24 @@ Public Class FrmMain
         frm.Show()
     End Sub
 
+    Private Sub 药品入库RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 药品入库RToolStripMenuItem.Click, tsbYPRK.Click, btnYPRK.Click
+        Dim frm As New FrmYPIn
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 入库查询CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 入库查询CToolStripMenuItem.Click, tsbRKCX.Click, btnRKCX.Click
+        Dim frm As New FrmRKCX
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 待购药品统计ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 待购药品统计ToolStripMenuItem.Click
+        Dim frm As New FrmDGYP
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
     Private Sub 工具栏TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工具栏TToolStripMenuItem.Click
         Tools.Visible = Not Tools.Visible
     End Sub

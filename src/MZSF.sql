@@ -53,11 +53,28 @@ CREATE TABLE tb_kc (
 CREATE TABLE tb_yp (
     [编号] TEXT,
     [项目种类] INTEGER,
+    [项目类型] INTEGER,
     [项目名称] TEXT,
     [拼音码] TEXT,
     [规格] TEXT,
     [单位] TEXT,
-    [售价] DOUBLE
+    [售价] DOUBLE,
+    [库存下限] DOUBLE
+);
+CREATE TABLE tb_rk (
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    [药品编码] TEXT,
+    [药品名称] TEXT,
+    [规格] TEXT,
+    [单位] TEXT,
+    [批号] TEXT,
+    [进价] DOUBLE,
+    [入库数量] DOUBLE,
+    [金额] DOUBLE,
+    [有效期] DATETIME,
+    [入库日期] DATETIME,
+    [操作员] TEXT,
+    [供药单位] TEXT
 );
 CREATE TABLE tb_temp (
     [NO] INTEGER PRIMARY KEY AUTOINCREMENT,
