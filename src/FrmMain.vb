@@ -40,6 +40,36 @@ Public Class FrmMain
         frm.Show()
     End Sub
 
+    Private Sub 收费员交班ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 收费员交班ToolStripMenuItem.Click, btnSFJB.Click
+        Dim frm As New FrmSFJB
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
+        Dim frm As New FrmSFTJ
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 项目损耗ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 项目损耗ToolStripMenuItem.Click
+        Dim frm As New FrmYJZ
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 查询销售记录ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 查询销售记录ToolStripMenuItem.Click
+        Dim frm As New FrmXSJL
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 收费项目ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 收费项目ToolStripMenuItem.Click, tsbSFXM.Click, btnSFXM.Click
+        Dim frm As New FrmSFXM
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
     Private Sub 工具栏TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工具栏TToolStripMenuItem.Click
         Tools.Visible = Not Tools.Visible
     End Sub

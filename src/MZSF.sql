@@ -53,9 +53,11 @@ CREATE TABLE tb_kc (
 CREATE TABLE tb_yp (
     [编号] TEXT,
     [项目种类] INTEGER,
+    [项目类型] INTEGER,
     [项目名称] TEXT,
     [拼音码] TEXT,
     [规格] TEXT,
+    [药品产地] TEXT,
     [单位] TEXT,
     [售价] DOUBLE
 );

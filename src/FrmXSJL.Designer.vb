@@ -1,0 +1,180 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmXSJL
+    Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。
+    '不要使用代码编辑器修改它。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.dtpBegin = New System.Windows.Forms.DateTimePicker
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.dtpEnd = New System.Windows.Forms.DateTimePicker
+        Me.rbMX = New System.Windows.Forms.RadioButton
+        Me.rbTJ = New System.Windows.Forms.RadioButton
+        Me.btnFind = New System.Windows.Forms.Button
+        Me.btnPrint = New System.Windows.Forms.Button
+        Me.btnQuit = New System.Windows.Forms.Button
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.dtpBegin)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.dtpEnd)
+        Me.GroupBox1.Controls.Add(Me.rbMX)
+        Me.GroupBox1.Controls.Add(Me.rbTJ)
+        Me.GroupBox1.Controls.Add(Me.btnFind)
+        Me.GroupBox1.Controls.Add(Me.btnPrint)
+        Me.GroupBox1.Controls.Add(Me.btnQuit)
+        Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupBox1.Location = New System.Drawing.Point(0, 0)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(757, 49)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "查询设置"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(6, 22)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(17, 12)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "从"
+        '
+        'dtpBegin
+        '
+        Me.dtpBegin.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.dtpBegin.Location = New System.Drawing.Point(29, 18)
+        Me.dtpBegin.Name = "dtpBegin"
+        Me.dtpBegin.Size = New System.Drawing.Size(140, 21)
+        Me.dtpBegin.TabIndex = 1
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(175, 22)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(17, 12)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "到"
+        '
+        'dtpEnd
+        '
+        Me.dtpEnd.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.dtpEnd.Location = New System.Drawing.Point(198, 18)
+        Me.dtpEnd.Name = "dtpEnd"
+        Me.dtpEnd.Size = New System.Drawing.Size(140, 21)
+        Me.dtpEnd.TabIndex = 3
+        '
+        'rbMX
+        '
+        Me.rbMX.AutoSize = True
+        Me.rbMX.Checked = True
+        Me.rbMX.Location = New System.Drawing.Point(350, 20)
+        Me.rbMX.Name = "rbMX"
+        Me.rbMX.Size = New System.Drawing.Size(71, 16)
+        Me.rbMX.TabIndex = 4
+        Me.rbMX.TabStop = True
+        Me.rbMX.Text = "销售明细"
+        Me.rbMX.UseVisualStyleBackColor = True
+        '
+        'rbTJ
+        '
+        Me.rbTJ.AutoSize = True
+        Me.rbTJ.Location = New System.Drawing.Point(430, 20)
+        Me.rbTJ.Name = "rbTJ"
+        Me.rbTJ.Size = New System.Drawing.Size(71, 16)
+        Me.rbTJ.TabIndex = 5
+        Me.rbTJ.Text = "销售统计"
+        Me.rbTJ.UseVisualStyleBackColor = True
+        '
+        'btnFind
+        '
+        Me.btnFind.Location = New System.Drawing.Point(515, 17)
+        Me.btnFind.Name = "btnFind"
+        Me.btnFind.Size = New System.Drawing.Size(75, 23)
+        Me.btnFind.TabIndex = 6
+        Me.btnFind.Text = "查询(&F)"
+        Me.btnFind.UseVisualStyleBackColor = True
+        '
+        'btnPrint
+        '
+        Me.btnPrint.Location = New System.Drawing.Point(596, 17)
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Size = New System.Drawing.Size(75, 23)
+        Me.btnPrint.TabIndex = 7
+        Me.btnPrint.Text = "打印(&P)"
+        Me.btnPrint.UseVisualStyleBackColor = True
+        '
+        'btnQuit
+        '
+        Me.btnQuit.Location = New System.Drawing.Point(677, 17)
+        Me.btnQuit.Name = "btnQuit"
+        Me.btnQuit.Size = New System.Drawing.Size(75, 23)
+        Me.btnQuit.TabIndex = 8
+        Me.btnQuit.Text = "退出(&Q)"
+        Me.btnQuit.UseVisualStyleBackColor = True
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgvInfo.BackgroundColor = System.Drawing.SystemColors.Window
+        Me.dgvInfo.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Location = New System.Drawing.Point(0, 49)
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.ReadOnly = True
+        Me.dgvInfo.RowTemplate.Height = 23
+        Me.dgvInfo.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgvInfo.Size = New System.Drawing.Size(757, 349)
+        Me.dgvInfo.TabIndex = 1
+        '
+        'FrmXSJL
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(757, 398)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Name = "FrmXSJL"
+        Me.Text = "查询销售记录"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents dtpBegin As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents dtpEnd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents rbMX As System.Windows.Forms.RadioButton
+    Friend WithEvents rbTJ As System.Windows.Forms.RadioButton
+    Friend WithEvents btnFind As System.Windows.Forms.Button
+    Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Friend WithEvents btnQuit As System.Windows.Forms.Button
+    Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
+End Class
