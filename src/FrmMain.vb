@@ -81,4 +81,34 @@ Public Class FrmMain
         Dim frm As New FrmOption
         frm.ShowDialog()
     End Sub
+
+    Private Sub 收费员交班ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 收费员交班ToolStripMenuItem.Click, btnSFJB.Click
+        Dim frm As New FrmSFJB
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
+        Dim frm As New FrmSFTJ
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 项目损耗ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 项目损耗ToolStripMenuItem.Click
+        Dim frm As New FrmYJZ
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 查询销售记录ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 查询销售记录ToolStripMenuItem.Click
+        Dim frm As New FrmXSJL
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 收费项目ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 收费项目ToolStripMenuItem.Click, tsbSFXM.Click, btnSFXM.Click
+        Dim frm As New FrmSFXM
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
 End Class

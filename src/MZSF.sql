@@ -57,6 +57,7 @@ CREATE TABLE tb_yp (
     [项目名称] TEXT,
     [拼音码] TEXT,
     [规格] TEXT,
+    [药品产地] TEXT,
     [单位] TEXT,
     [售价] DOUBLE,
     [库存下限] DOUBLE
