@@ -8,6 +8,10 @@ Public Class FrmMain
         Else
             tslReg.Text = "未注册"
         End If
+        ' 系统选项 asks for the expiry list and the list of drugs to buy to open at start.
+        Dim db As New DataBase
+        If db.RunSelectOle("select 内容 from tb_system where 项目='有效期预警'")(0)("内容") = "1" Then 缺货有效期ToolStripMenuItem.PerformClick()
+        If Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SoftWare\TelveRen\《belnerix》门诊收费系统\").GetValue("待购药品") = "1" Then 待购药品统计ToolStripMenuItem.PerformClick()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
