@@ -8,6 +8,10 @@ Public Class FrmMain
         Else
             tslReg.Text = "未注册"
         End If
+        ' 系统选项 asks for the expiry list and the list of drugs to buy to open at start.
+        Dim db As New DataBase
+        If db.RunSelectOle("select 内容 from tb_system where 项目='有效期预警'")(0)("内容") = "1" Then 缺货有效期ToolStripMenuItem.PerformClick()
+        If Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SoftWare\TelveRen\《belnerix》门诊收费系统\").GetValue("待购药品") = "1" Then 待购药品统计ToolStripMenuItem.PerformClick()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -46,6 +50,24 @@ Public Class FrmMain
         frm.Show()
     End Sub
 
+    Private Sub 药品入库RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 药品入库RToolStripMenuItem.Click, tsbYPRK.Click, btnYPRK.Click
+        Dim frm As New FrmYPIn
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 入库查询CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 入库查询CToolStripMenuItem.Click, tsbRKCX.Click, btnRKCX.Click
+        Dim frm As New FrmRKCX
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 待购药品统计ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 待购药品统计ToolStripMenuItem.Click
+        Dim frm As New FrmDGYP
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
     Private Sub 工具栏TToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工具栏TToolStripMenuItem.Click
         Tools.Visible = Not Tools.Visible
     End Sub
@@ -68,5 +90,35 @@ Public Class FrmMain
     Private Sub 系统选项ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统选项ToolStripMenuItem.Click, btnOpction.Click
         Dim frm As New FrmOption
         frm.ShowDialog()
+    End Sub
+
+    Private Sub 收费员交班ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 收费员交班ToolStripMenuItem.Click, btnSFJB.Click
+        Dim frm As New FrmSFJB
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
+        Dim frm As New FrmSFTJ
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 项目损耗ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 项目损耗ToolStripMenuItem.Click
+        Dim frm As New FrmYJZ
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 查询销售记录ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 查询销售记录ToolStripMenuItem.Click
+        Dim frm As New FrmXSJL
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub 收费项目ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 收费项目ToolStripMenuItem.Click, tsbSFXM.Click, btnSFXM.Click
+        Dim frm As New FrmSFXM
+        frm.MdiParent = Me
+        frm.Show()
     End Sub
 End Class
