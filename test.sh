@@ -12,7 +12,7 @@ dotnet build tests/Tests.vbproj -nologo -v q
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export MONO_IOMAP=all
 set +e
-xvfb-run -a mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow -parallel none | tee /tmp/xunit.$$.log
+timeout 1800 xvfb-run -a mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow -parallel none | tee /tmp/xunit.$$.log
 rc=${PIPESTATUS[0]}
 line=$(grep 'Total: ' /tmp/xunit.$$.log | tail -1)
 n() { echo "$line" | sed -n "s/.*$1: \([0-9]*\).*/\1/p"; }
