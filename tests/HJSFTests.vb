@@ -46,7 +46,7 @@ Public Class HJSFTests
     Public Sub ABillOfTwoDrugsAndAServiceIsSavedAsOneReceiptTakenOffStockAndPrintedInCapitals()
         Dim file As String = Ui.NewDatabase(Seed)
         Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.Yes)
-        Dim invoice As String = Nothing, nextNo As String = Nothing
+        Dim invoice As String = Nothing, nextNo As String = Nothing, reprint As String = Nothing
         DataBase.Name = "admin"
         Ui.WhenShown(Of FrmMain)(Sub(m) m.划价收费ToolStripMenuItem.PerformClick())
         Ui.WhenShown(Of FrmHJSF)(Sub(f)
@@ -64,16 +64,22 @@ Public Class HJSFTests
                                      Dim fp As FrmBZFP = Application.OpenForms.OfType(Of FrmBZFP).Single()
                                      invoice = fp.ReportViewer1.Controls(0).Text
                                      fp.Close()
+                                     f.tbnReturn.PerformClick()
+                                     Dim fl As FrmFLFP = Application.OpenForms.OfType(Of FrmFLFP).Single()
+                                     reprint = fl.ReportViewer1.Controls(0).Text
+                                     fl.Close()
                                      f.MdiParent.Close()
                                  End Sub)
         Application.Run(New FrmMain)
-        Assert.Equal({"收费成功，是否打印发票?"}, messages)
+        Assert.Equal({"收费成功，是否打印发票?", "是否重新打印发票?"}, messages)
         Assert.Equal(3L, Ui.Scalar(file, "SELECT count(*) FROM tb_sf WHERE 票据号=1 AND 病人姓名='张三' AND 医生姓名='李医生' AND 实收金额=60"))
         Assert.Equal(98.0, Ui.Scalar(file, "SELECT 库存数量 FROM tb_kc WHERE 药品编码='Y001'"))
         Assert.Equal(7.0, Ui.Scalar(file, "SELECT 库存数量 FROM tb_kc WHERE 药品编码='Y002'"))
         Assert.Equal(0L, Ui.Scalar(file, "SELECT count(*) FROM tb_temp"))
         Assert.Equal("2", nextNo)
         Assert.Contains("陆拾元整", invoice)
+        Assert.Contains("门诊收费分类发票", reprint)
+        Assert.Contains("1" + vbTab + "检查费" + vbTab + "20", reprint)
     End Sub
 
     <Fact>
