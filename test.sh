@@ -1,12 +1,8 @@
 #!/bin/bash
-# Installs what the build and the tests need, builds, and runs the tests under Mono and Xvfb.
+# Installs what the build and the tests need (through run.sh), builds, and runs the tests under
+# Mono and Xvfb.
 set -e
 cd "$(dirname "$0")"
-pkgs="mono-runtime mono-devel libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil libmono-sqlite4.0-cil libgdiplus xvfb xauth sqlite3"
-if ! dpkg -s $pkgs >/dev/null 2>&1; then
-  apt-get update -qq
-  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $pkgs >/dev/null
-fi
 ./run.sh --prepare
 dotnet build tests/Tests.vbproj -nologo -v q
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
