@@ -6,12 +6,10 @@ Public Class ExpiryTests
     ''' <summary>Opens 药品有效期查询 from the main window and runs act on it.</summary>
     Private Shared Sub WithExpiryForm(ByVal act As Action(Of FrmYXQ))
         Ui.NewDatabase(StockSql("近效药", 30), StockSql("远效药", 400))
-        Ui.WhenShown(Of FrmMain)(Sub(m)
-                                     m.缺货有效期ToolStripMenuItem.PerformClick()
-                                     act(m.MdiChildren.OfType(Of FrmYXQ).Single())
-                                     m.Close()
-                                 End Sub)
-        Application.Run(New FrmMain)
+        Ui.RunMain(Sub(m)
+                       m.缺货有效期ToolStripMenuItem.PerformClick()
+                       act(m.MdiChildren.OfType(Of FrmYXQ).Single())
+                   End Sub)
     End Sub
 
     <Fact>
@@ -23,9 +21,7 @@ Public Class ExpiryTests
                                listed.Add(r.Cells("药品名称").Value & "|" & r.Cells("金额").Value)
                            Next
                            f.btnPrint.PerformClick()
-                           Dim print As FrmPrintYXQ = Application.OpenForms.OfType(Of FrmPrintYXQ).Single()
-                           report = print.ReportViewer1.Controls(0).Text
-                           print.Close()
+                           report = Ui.Report(Of FrmPrintYXQ)()
                        End Sub)
         Assert.Empty(messages)
         Assert.Equal({"近效药|10", "金额合计：|10", "|"}, listed)

@@ -7,12 +7,8 @@ Public Class MainTests
         Dim key As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\TelveRen\《belnerix》门诊收费系统\")
         key.SetValue("待购药品", "1")
         Dim opened As String() = Nothing
-        Ui.WhenShown(Of FrmMain)(Sub(m)
-                                     opened = m.MdiChildren.Select(Function(f) f.GetType().Name).ToArray()
-                                     m.Close()
-                                 End Sub)
         Try
-            Application.Run(New FrmMain)
+            Ui.RunMain(Sub(m) opened = m.MdiChildren.Select(Function(f) f.GetType().Name).ToArray())
         Finally
             key.SetValue("待购药品", "0")
         End Try

@@ -4,7 +4,7 @@ Public Class OptionTests
         Dim file As String = Ui.NewDatabase()
         Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.No)
         Dim shownTitle As String = Nothing
-        Ui.WhenShown(Of FrmMain)(Sub(m)
+        Ui.RunMain(Sub(m)
                                      Ui.WhenShown(Of FrmOption)(Sub(o)
                                                                     o.tbBT.Text = "新标题"
                                                                     o.btnSave.PerformClick()
@@ -15,9 +15,7 @@ Public Class OptionTests
                                                                     o.Close()
                                                                 End Sub)
                                      m.系统选项ToolStripMenuItem.PerformClick()
-                                     m.Close()
                                  End Sub)
-        Application.Run(New FrmMain)
         Assert.Equal({"系统参数设置成功。重新启动软件后设置生效，是否重启？"}, messages)
         Assert.Equal("新标题", shownTitle)
         Assert.Equal("新标题", Ui.Scalar(file, "select 内容 from tb_system where 项目='打印标题'"))

@@ -1,6 +1,3 @@
-Imports System.Runtime.ExceptionServices
-Imports Microsoft.Reporting.WinForms
-
 Public Class StatTests
     ' Two receipts charged today by 张三, each of a drug and a service line: No. 1 of 50 paid 45
     ' (打折优惠), No. 2 of 20 charged to account (记帐收费).
@@ -18,29 +15,17 @@ Public Class StatTests
         Ui.NewDatabase(sql.Concat({Bills}).ToArray())
         DataBase.Name = "张三"
         Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.OK)
-        Dim failure As Exception = Nothing
-        Ui.WhenShown(Of FrmMain)(Sub(f)
-                                     Try
-                                         item(f).PerformClick()
-                                         act(f.MdiChildren.OfType(Of T)().Single())
-                                     Catch ex As Exception
-                                         failure = ex
-                                     Finally
-                                         f.Close()
-                                     End Try
-                                 End Sub)
-        Application.Run(New FrmMain)
-        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+        Ui.RunMain(Sub(f)
+                       item(f).PerformClick()
+                       act(f.MdiChildren.OfType(Of T)().Single())
+                   End Sub)
         Return messages
     End Function
 
     ''' <summary>Clicks print and returns the report that the print form P shows, closing it.</summary>
     Private Shared Function Printed(Of P As Form)(ByVal print As Button) As String
         print.PerformClick()
-        Dim frm As P = Application.OpenForms.OfType(Of P)().Single()
-        Dim report As String = frm.Controls.OfType(Of ReportViewer)().Single().Controls(0).Text
-        frm.Close()
-        Return report
+        Return Ui.Report(Of P)()
     End Function
 
     <Fact>

@@ -8,19 +8,11 @@ Public Class StockTests
     ''' </summary>
     Private Function Report(Of T As Form, P As Form)(ByVal item As Func(Of FrmMain, ToolStripItem), ByVal act As Action(Of T)) As String
         Dim text As String = Nothing
-        Ui.WhenShown(Of FrmMain)(Sub(m)
-                                     Ui.WhenShown(Of T)(Sub(f)
-                                                            act(f)
-                                                            Dim pf As Form = Nothing
-                                                            For Each o As Form In Application.OpenForms
-                                                                If TypeOf o Is P Then pf = o
-                                                            Next
-                                                            If pf IsNot Nothing Then text = pf.Controls(0).Controls(0).Text : pf.Close()
-                                                            m.Close()
-                                                        End Sub)
-                                     item(m).PerformClick()
-                                 End Sub)
-        Application.Run(New FrmMain)
+        Ui.RunMain(Sub(m)
+                       item(m).PerformClick()
+                       act(m.MdiChildren.OfType(Of T)().Single())
+                       text = Ui.Report(Of P)()
+                   End Sub)
         Return text
     End Function
 

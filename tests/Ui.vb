@@ -2,6 +2,7 @@
 ' the program opens modally, given from a Windows Forms timer once the window shows.
 Imports System.IO
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 Imports Mono.Data.Sqlite
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -54,6 +55,33 @@ Public Module Ui
                             End Sub
         tm.Start()
         Return tm
+    End Function
+
+    ''' <summary>
+    ''' Runs the main window, hands it to act once shown and closes it; an exception in act is
+    ''' thrown again here.
+    ''' </summary>
+    Public Sub RunMain(ByVal act As Action(Of FrmMain))
+        Dim failure As Exception = Nothing
+        WhenShown(Of FrmMain)(Sub(m)
+                                  Try
+                                      act(m)
+                                  Catch ex As Exception
+                                      failure = ex
+                                  Finally
+                                      m.Close()
+                                  End Try
+                              End Sub)
+        Application.Run(New FrmMain)
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>The text of the report that the open print form P shows; closes the form.</summary>
+    Public Function Report(Of P As Form)() As String
+        Dim frm As P = Application.OpenForms.OfType(Of P)().Single()
+        Dim text As String = frm.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single().Controls(0).Text
+        frm.Close()
+        Return text
     End Function
 
     ''' <summary>
