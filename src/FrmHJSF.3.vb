@@ -26,7 +26,7 @@ Partial Public Class FrmHJSF
             tbDoctor.Focus()
             Return
         End If
-        If Me.dgvInfo.Rows.Count < 1 Then
+        If Me.dgvInfo.Rows.Count < 2 Then
             MessageBox.Show("请输入收费项目后再保存", "启新软件", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             YesNo = False
             tbXMPY.Focus()

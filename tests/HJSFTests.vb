@@ -110,6 +110,23 @@ Public Class HJSFTests
     End Sub
 
     <Fact>
+    Public Sub SavingWithEveryLineDeletedIsRefusedAndWritesNothing()
+        Dim file As String = Ui.NewDatabase(Seed)
+        Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.Yes)
+        OnForm(Sub(f)
+                   Enter(f.tbBRPY)
+                   Pick(f.dgdgoodBR, 0)
+                   Enter(f.tbDoctor)
+                   Pick(f.dgdGoodYS, 0)
+                   Stage(f, 0, "2")
+                   Pick(f.dgvInfo, 0)
+                   f.tbnSave.PerformClick()
+               End Sub)
+        Assert.Equal({"你确认要删除此药品记录吗？", "请输入收费项目后再保存"}, messages)
+        Assert.Equal(0L, Ui.Scalar(file, "SELECT count(*) FROM tb_sf"))
+    End Sub
+
+    <Fact>
     Public Sub PickingAPatientWithABillOffersItsLinesWhenPrescriptionImportIsOn()
         Dim file As String = Ui.NewDatabase(Seed.Concat({
             "UPDATE tb_system SET 内容='1' WHERE 项目='处方导入'",
