@@ -15,6 +15,7 @@ Public Class DataBase
         Application.EnableVisualStyles()
         Dim rkx1 As RegistryKey
         rkx1 = Registry.LocalMachine.OpenSubKey("SoftWare\TelveRen\《belnerix》门诊收费系统\", True)
+        blnAutoBak = rkx1.GetValue("自动备份") = "1"
         Dim db As New DataBase
         Dim dv As New DataView
         dv = db.RunSelectOle("SELECT 内容 FROM tb_system WHERE 项目='单位名称'")

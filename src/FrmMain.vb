@@ -14,6 +14,16 @@ Public Class FrmMain
         If Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SoftWare\TelveRen\《belnerix》门诊收费系统\").GetValue("待购药品") = "1" Then 待购药品统计ToolStripMenuItem.PerformClick()
     End Sub
 
+    ''' <summary>退出程序时自动备份数据库: copies the database to Backup\MZSF(date).mdb beside it.</summary>
+    Private Sub FrmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If DataBase.blnAutoBak Then
+            Dim mdb As String = DataBase.oConn.Split("'"c)(1).Trim().Replace("\"c, IO.Path.DirectorySeparatorChar)
+            Dim bak As String = IO.Path.Combine(IO.Path.GetDirectoryName(mdb), "Backup")
+            IO.Directory.CreateDirectory(bak)
+            IO.File.Copy(mdb, IO.Path.Combine(bak, "MZSF" + Now.ToString("yyyyMMdd") + ".mdb"), True)
+        End If
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         tslTime.Text = Now.ToString
     End Sub

@@ -1,4 +1,3 @@
-Imports System.Linq
 Imports System.Reflection
 
 ' 划价收费 (FrmHJSF): a patient, a doctor, two drugs in stock and a service item.
