@@ -56,10 +56,10 @@ Partial Public Class FrmHJSF
                 ' When chkJG is ticked nothing is added and focus moves to the price box.
                 If chkJG.Checked = False Then
                     If tsbYP.Checked = True Then    '收费操作
-                        Dim kc As Double
+                        Dim kc As Double = -1
                         ' A stock row must match type, drug code, batch and purchase price
                         ' together, so the same drug in another batch or at another cost is
-                        ' counted separately.
+                        ' counted separately; with no such row the item is refused.
                         Dim cmdkc As New OleDbCommand("select * from tb_kc where 项目类型=? and 药品编码=? and 批号=? and 进价=?", OleCon)
                         cmdkc.Parameters.AddWithValue("?", Convert.ToDouble(tbLX.Text.Trim()))
                         cmdkc.Parameters.AddWithValue("?", tbID.Text.Trim())
@@ -157,6 +157,7 @@ Partial Public Class FrmHJSF
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            OleCon.Close()
         End Try
     End Sub
     Private Sub btnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -225,20 +226,23 @@ Partial Public Class FrmHJSF
         dgdGoodYS.Visible = False
     End Sub
     Private Sub cbbLX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tscFS.KeyPress
+        Dim dYH As Double
         ' Enter fills the paid amount only while it is empty, so an amount already entered is
         ' kept.
         If e.KeyChar = ChrW(Keys.Enter) And Me.tbSS.Text.Trim = String.Empty Then
             If Me.tscFS.Text = "打折优惠" Then
-                ' The value entered is the final amount after discount, not a rate.
-                Me.tbSS.Text = Format(Double.Parse(InputBox("请输入优惠后金额：", "优惠打折")), "f")
-            Else
+                ' The value entered is the final amount after discount, not a rate. A cancelled
+                ' or empty prompt leaves the paid amount as it is.
+                If Double.TryParse(InputBox("请输入优惠后金额：", "优惠打折"), dYH) Then Me.tbSS.Text = Format(dYH, "f")
+            ElseIf Me.tbHJ.Text.Trim <> String.Empty Then
                 Me.tbSS.Text = Format(Double.Parse(Me.tbHJ.Text), "f")
             End If
         End If
     End Sub
     Private Sub cbbLX_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscFS.SelectedIndexChanged
+        Dim dYH As Double
         If Me.tscFS.Text = "打折优惠" Then
-            Me.tbSS.Text = Format(Double.Parse(InputBox("请输入优惠后金额：", "优惠打折")), "f")
+            If Double.TryParse(InputBox("请输入优惠后金额：", "优惠打折"), dYH) Then Me.tbSS.Text = Format(dYH, "f")
         Else
             ' With no total yet, the paid amount is left as it is.
             If Me.tbHJ.Text.Trim <> String.Empty Then

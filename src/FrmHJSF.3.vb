@@ -39,6 +39,7 @@ Partial Public Class FrmHJSF
             Return
         End If
         Dim dssf As DataSet
+        Dim tran As OleDbTransaction = Nothing
         '''**收费处理**'''
         If YesNo Then
             '选择中间表
@@ -70,8 +71,10 @@ Partial Public Class FrmHJSF
                 ' The connection stays open for the whole loop, and SelectView reuses it without
                 ' closing it.
                 Me.OleCon.Open()
-                ' Each INSERT and UPDATE commits on its own. If a row fails, the rows before it
-                ' stay written and the remaining rows are skipped.
+                ' The INSERTs and UPDATEs commit together: if a row fails, none of the receipt
+                ' is written and the items stay staged.
+                tran = Me.OleCon.BeginTransaction()
+                cmd.Transaction = tran
                 For I = 0 To dssf.Tables(0).Rows.Count - 1
                     zxmlx = CType(dssf.Tables(0).Rows(I).Item("项目种类"), String)
                     ' Kind 1 rows are recorded and deducted from tb_kc, while kind 2 rows are only
@@ -210,10 +213,12 @@ Partial Public Class FrmHJSF
                     End If
 
                 Next
+                tran.Commit()
             Catch ex As Exception
-                ' After an error the method still goes on to clear the form and empty tb_temp
-                ' below.
+                ' After an error nothing is cleared: the form and tb_temp keep the items.
+                If tran IsNot Nothing Then tran.Rollback()
                 MessageBox.Show(ex.Message)
+                Return
             Finally
                 Me.OleCon.Close()
             End Try
@@ -498,6 +503,7 @@ Partial Public Class FrmHJSF
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Me.OleCon.Close()
         End Try
 
     End Sub

@@ -119,6 +119,7 @@ Partial Public Class FrmHJSF
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            OleCon.Close()
         End Try
     End Sub
     Private Sub dgdGoodYS_CellDoubleClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdGoodYS.CellDoubleClick
@@ -174,6 +175,7 @@ Partial Public Class FrmHJSF
                         Else
                             tbHJ.Text = "0.00"
                             tbSS.Text = "0.00"
+                            lblSum.Text = tbHJ.Text
                         End If
                         tbXMPY.Focus()
                     Catch ex As Exception
@@ -211,6 +213,7 @@ Partial Public Class FrmHJSF
                         Else
                             tbHJ.Text = "0.00"
                             tbSS.Text = "0.00"
+                            lblSum.Text = tbHJ.Text
                         End If
                         tbXMPY.Focus()
                     Catch ex As Exception
@@ -291,14 +294,15 @@ Partial Public Class FrmHJSF
                     ' The stock row is found by type, code, batch and cost price, the same key the
                     ' prescription import uses.
                     dv_ = SelectView("select * from tb_kc where 项目类型=? and 药品编码=? and 批号=? and 进价=?", Convert.ToDouble(tbLX.Text.Trim), tbID.Text.Trim, tbPH.Text.Trim, Convert.ToDouble(tbJJ.Text.Trim))
-                    Dim l_Surplus As Double
+                    Dim l_Surplus As Double = -1
                     Dim l_Store As Double
                     Dim l_Buytot As Double
                     If dv_.Table.Rows.Count > 0 Then
                         l_Store = dv_(0)("库存数量")
                         l_Buytot = tbNm.Text
                         ' Surplus is stock minus quantity. With 10 in stock, a quantity of 10
-                        ' leaves 0 and is accepted, while 11 leaves -1 and is refused.
+                        ' leaves 0 and is accepted, while 11 leaves -1 and is refused, as is an
+                        ' item with no stock row.
                         l_Surplus = l_Store - l_Buytot
                     End If
                     If l_Surplus >= 0 Then
@@ -389,6 +393,7 @@ Partial Public Class FrmHJSF
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            OleCon.Close()
         End Try
     End Sub
     Private Sub btnYS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYS.Click

@@ -41,8 +41,25 @@ Namespace Global.System.Data.OleDb
             If Sqlite IsNot Nothing Then Sqlite.Close()
         End Sub
 
+        ' SQLite's transaction holds every command of the connection until Commit or Rollback.
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction With {.Sqlite = Sqlite.BeginTransaction()}
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
+        End Sub
+    End Class
+
+    Public Class OleDbTransaction
+        Friend Sqlite As SqliteTransaction
+
+        Public Sub Commit()
+            Sqlite.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Sqlite.Rollback()
         End Sub
     End Class
 
@@ -63,6 +80,7 @@ Namespace Global.System.Data.OleDb
         Implements IDisposable
         Public CommandText As String
         Public Connection As OleDbConnection
+        Public Transaction As OleDbTransaction
         Public ReadOnly Parameters As New OleDbParameterCollection
 
         Public Sub New()

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 
 ' 划价收费 (FrmHJSF): a patient, a doctor, two drugs in stock and a service item.
 Public Class HJSFTests
@@ -32,13 +33,29 @@ Public Class HJSFTests
         Enter(f.tbNm)
     End Sub
 
-    ' Runs act on FrmHJSF opened on its own, as the main window opens it.
+    ' Runs act on FrmHJSF opened on its own, as the main window opens it; an exception that a
+    ' handler lets out is thrown again here.
     Private Shared Sub OnForm(ByVal act As Action(Of FrmHJSF))
+        Dim failure As Exception = Nothing
         Ui.WhenShown(Of FrmHJSF)(Sub(f)
-                                     act(f)
-                                     f.Close()
+                                     Try
+                                         act(f)
+                                     Catch ex As Exception
+                                         failure = ex
+                                     Finally
+                                         f.Close()
+                                     End Try
                                  End Sub)
         Application.Run(New FrmHJSF)
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ' Picks the patient and the doctor with Enter and a double-click.
+    Private Shared Sub PatientAndDoctor(ByVal f As FrmHJSF)
+        Enter(f.tbBRPY)
+        Pick(f.dgdgoodBR, 0)
+        Enter(f.tbDoctor)
+        Pick(f.dgdGoodYS, 0)
     End Sub
 
     <Fact>
@@ -94,6 +111,106 @@ Public Class HJSFTests
     End Sub
 
     <Fact>
+    Public Sub ADrugWhoseStockRowIsGoneIsRefusedWithTheQuantityOrWithATypedPrice()
+        Dim file As String = Ui.NewDatabase(Seed)
+        Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.OK)
+        OnForm(Sub(f)
+                   For Each typedPrice As Boolean In {False, True}
+                       f.chkJG.Checked = typedPrice
+                       Enter(f.tbXMPY)
+                       Pick(f.dgdGoodXM, 0)
+                       Ui.Scalar(file, "DELETE FROM tb_kc WHERE 药品编码='" + f.tbID.Text + "'")
+                       f.tbNm.Text = "1"
+                       Enter(f.tbNm)
+                       If typedPrice Then Enter(f.tbPrice)
+                   Next
+               End Sub)
+        Assert.Equal({"当前药品库存不足，不能收费!", "当前药品库存不足，不能收费!"}, messages)
+        Assert.Equal(0L, Ui.Scalar(file, "SELECT count(*) FROM tb_temp"))
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatFailsPartWayWritesNoneOfTheReceiptAndKeepsTheLines()
+        Dim file As String = Ui.NewDatabase(Seed.Concat({
+            "CREATE TRIGGER locked BEFORE UPDATE ON tb_kc WHEN NEW.药品编码='Y002' BEGIN SELECT RAISE(ABORT,'tb_kc locked'); END"}).ToArray())
+        Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.Yes)
+        Dim number As String = Nothing
+        OnForm(Sub(f)
+                   PatientAndDoctor(f)
+                   Stage(f, 0, "2")
+                   Stage(f, 1, "3")
+                   f.tbnSave.PerformClick()
+                   number = f.lblNo.Text
+               End Sub)
+        Assert.Single(messages)
+        Assert.Contains("tb_kc locked", messages(0))
+        Assert.Equal(0L, Ui.Scalar(file, "SELECT count(*) FROM tb_sf"))
+        Assert.Equal(100.0, Ui.Scalar(file, "SELECT 库存数量 FROM tb_kc WHERE 药品编码='Y001'"))
+        Assert.Equal(2L, Ui.Scalar(file, "SELECT count(*) FROM tb_temp"))
+        Assert.Equal("1", number)
+    End Sub
+
+    <Fact>
+    Public Sub AfterALineFailsToBeWrittenTheNextLineIsWrittenOnEveryPath()
+        Dim file As String = Ui.NewDatabase(Seed.Concat({
+            "UPDATE tb_system SET 内容='1' WHERE 项目='处方导入'",
+            "INSERT INTO tb_sf (票据号,病人id,病人姓名,医生姓名,项目种类,项目类型,项目ID,项目名称,批号,数量,进价,销价,单项累计) VALUES (1,'B001','张三','李医生',1,1,'Y001','阿莫西林胶囊','P1',2,8,12.5,25)",
+            "CREATE TRIGGER locked BEFORE INSERT ON tb_temp WHEN NEW.id='Y001' BEGIN SELECT RAISE(ABORT,'tb_temp locked'); END"}).ToArray())
+        Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.Yes)
+        OnForm(Sub(f)
+                   ' The last visit's lines, by double-click and by Enter on the patient.
+                   Enter(f.tbBRPY)
+                   Pick(f.dgdgoodBR, 0)
+                   Stage(f, 1, "1")
+                   Enter(f.tbBRPY)
+                   Raise(f.dgdgoodBR, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                   Enter(f.dgdgoodBR)
+                   Stage(f, 1, "1")
+                   ' A line by the quantity's Enter, then by the typed price's Enter.
+                   Stage(f, 0, "1")
+                   Stage(f, 1, "1")
+                   f.chkJG.Checked = True
+                   Stage(f, 0, "1")
+                   Enter(f.tbPrice)
+                   Stage(f, 1, "1")
+                   Enter(f.tbPrice)
+               End Sub)
+        Assert.Equal(4, messages.Where(Function(m) m.Contains("tb_temp locked")).Count())
+        Assert.Equal({"存在此病人就诊信息，是否导入？", "存在此病人就诊信息，是否导入？"}, messages.Where(Function(m) Not m.Contains("tb_temp locked")))
+        Assert.Equal(3L, Ui.Scalar(file, "SELECT count(*) FROM tb_temp WHERE id='Y002'"))
+    End Sub
+
+    <Fact>
+    Public Sub WithNoTotalOrACancelledDiscountThePaymentTypeLeavesThePaidAmount()
+        Ui.NewDatabase(Seed)
+        Ui.AnswerMessages(DialogResult.No)
+        Dim prompt As New Timer With {.Interval = 100}
+        AddHandler prompt.Tick, Sub()
+                                    For Each p As Form In Application.OpenForms
+                                        If p.Text = "优惠打折" AndAlso p.Visible Then
+                                            p.DialogResult = DialogResult.Cancel
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        prompt.Start()
+        Dim paid As New List(Of String)
+        OnForm(Sub(f)
+                   PatientAndDoctor(f)
+                   Stage(f, 0, "2")
+                   f.tbnSave.PerformClick()
+                   Enter(f.tscFS.ComboBox)
+                   paid.Add(f.tbSS.Text)
+                   f.tscFS.SelectedIndex = 2
+                   paid.Add(f.tbSS.Text)
+                   Enter(f.tscFS.ComboBox)
+                   paid.Add(f.tbSS.Text)
+               End Sub)
+        prompt.Stop()
+        Assert.Equal({"", "", ""}, paid)
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickingALineDeletesThatLineOnlyAndTheTotalFollows()
         Dim file As String = Ui.NewDatabase(Seed)
         Ui.AnswerMessages(DialogResult.Yes)
@@ -113,10 +230,7 @@ Public Class HJSFTests
         Dim file As String = Ui.NewDatabase(Seed)
         Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.Yes)
         OnForm(Sub(f)
-                   Enter(f.tbBRPY)
-                   Pick(f.dgdgoodBR, 0)
-                   Enter(f.tbDoctor)
-                   Pick(f.dgdGoodYS, 0)
+                   PatientAndDoctor(f)
                    Stage(f, 0, "2")
                    Pick(f.dgvInfo, 0)
                    f.tbnSave.PerformClick()
