@@ -19,7 +19,7 @@ Public Class FrmPrintYSTJ
             Dim Title As ReportParameter
             Dim Limit As ReportParameter
             Dim Limit2 As ReportParameter
-            Title = New ReportParameter("rpt_BT", DataBase.strUnit + "    月份工资表")
+            Title = New ReportParameter("rpt_BT", DataBase.strUnit + "    医生工作统计表")
             Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {Title})
             ' CStr formats the dates with the current culture, so the printed range follows the
             ' Windows regional settings.

@@ -27,7 +27,7 @@ Public Class DoctorStatisticsTests
                                  End Sub)
         Assert.Equal({"张医生|34|24|10", "李医生|9.5|9.5|0", "合计：|43.5|33.5|10"}, rows.Take(3))
         Assert.Equal({"医生|合计|西药|诊疗", "张医生|34|24|10", "李医生|9.5|9.5|0", "合计：|43.5|33.5|10"}, sheet.Take(4))
-        Assert.Contains("月份工资表", report)
+        Assert.Contains("rpt_BT：" + DataBase.strUnit + "    医生工作统计表", report)
         Assert.Contains("李医生", report)
     End Sub
 End Class
