@@ -28,7 +28,7 @@ Public Class FrmOption
             Dim reg As RegistryKey
             ' If the key is missing, reg is Nothing and the next line throws, so the three
             ' registry settings stay unset.
-            reg = Registry.LocalMachine.OpenSubKey("SoftWare\TelveRen\《belnerix》门诊收费系统\", True)
+            reg = Registry.LocalMachine.OpenSubKey("SoftWare\TelveRen\《belnerix》门诊收费系统\")
 
             ' The registry text must match a combo item exactly. If it matches none, no layout is
             ' selected, and saving then writes an empty string.
@@ -60,6 +60,7 @@ Public Class FrmOption
                 Case Else
                     Me.chkAuto.Checked = False
             End Select
+            reg.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -119,6 +120,9 @@ Public Class FrmOption
             Else
                 sr3.SetValue("待购药品", "0")
             End If
+            sr.Close()
+            sr2.Close()
+            sr3.Close()
 
             Dim myResult As DialogResult
             myResult = MessageBox.Show("系统参数设置成功。重新启动软件后设置生效，是否重启？", "启新软件", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
