@@ -112,9 +112,12 @@ Public Class DataBase
     End Function
     Public OleConn As OleDb.OleDbConnection
     Public Sub Open()
-        ' The connection is created only once per instance and then reused.
+        ' The connection is created only once per instance and then reused, opened again after
+        ' each Close.
         If OleConn Is Nothing Then
             OleConn = New OleDb.OleDbConnection(oConn)
+            OleConn.Open()
+        ElseIf OleConn.State = ConnectionState.Closed Then
             OleConn.Open()
         End If
     End Sub
@@ -135,18 +138,21 @@ Public Class DataBase
         Catch ex As Exception
             ' On failure the message is shown and the function returns Nothing.
             MessageBox.Show(ex.Message)
+        Finally
+            Close()
         End Try
-
-        Close()
     End Function
     Public Function RunDelOrInsOle(ByVal sOleString As String)
         Try
             Open()
             Dim xcom As New OleDb.OleDbCommand(sOleString, OleConn)
             xcom.ExecuteNonQuery()
-
+            Return True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Return False
+        Finally
+            Close()
         End Try
     End Function
     Public Function RunSelect(ByVal sString As String) As DataSet
@@ -158,8 +164,8 @@ Public Class DataBase
             Return ds
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Close()
         End Try
-
-        Close()
     End Function
 End Class
