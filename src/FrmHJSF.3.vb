@@ -3,6 +3,8 @@ Partial Public Class FrmHJSF
     Inherits System.Windows.Forms.Form
     Private OleAda As New OleDbDataAdapter
     Private TJid As Integer
+    ' The save's transaction while it runs, so SelectView's lookups in the loop join it.
+    Private Tran As OleDbTransaction
 
     Friend WithEvents tbDoctor As System.Windows.Forms.TextBox
     Friend WithEvents tbBRID As System.Windows.Forms.TextBox
@@ -39,7 +41,6 @@ Partial Public Class FrmHJSF
             Return
         End If
         Dim dssf As DataSet
-        Dim tran As OleDbTransaction = Nothing
         '''**收费处理**'''
         If YesNo Then
             '选择中间表
@@ -73,8 +74,8 @@ Partial Public Class FrmHJSF
                 Me.OleCon.Open()
                 ' The INSERTs and UPDATEs commit together: if a row fails, none of the receipt
                 ' is written and the items stay staged.
-                tran = Me.OleCon.BeginTransaction()
-                cmd.Transaction = tran
+                Tran = Me.OleCon.BeginTransaction()
+                cmd.Transaction = Tran
                 For I = 0 To dssf.Tables(0).Rows.Count - 1
                     zxmlx = CType(dssf.Tables(0).Rows(I).Item("项目种类"), String)
                     ' Kind 1 rows are recorded and deducted from tb_kc, while kind 2 rows are only
@@ -213,13 +214,14 @@ Partial Public Class FrmHJSF
                     End If
 
                 Next
-                tran.Commit()
+                Tran.Commit()
             Catch ex As Exception
                 ' After an error nothing is cleared: the form and tb_temp keep the items.
-                If tran IsNot Nothing Then tran.Rollback()
+                If Tran IsNot Nothing Then Tran.Rollback()
                 MessageBox.Show(ex.Message)
                 Return
             Finally
+                Tran = Nothing
                 Me.OleCon.Close()
             End Try
         End If
@@ -367,6 +369,7 @@ Partial Public Class FrmHJSF
     ''' </summary>
     Private Function SelectView(ByVal sql As String, ByVal ParamArray values() As Object) As DataView
         Using cmdSel As New OleDbCommand(sql, Me.OleCon)
+            cmdSel.Transaction = Tran
             For Each v As Object In values
                 cmdSel.Parameters.AddWithValue("?", v)
             Next
