@@ -134,13 +134,13 @@ Partial Public Class FrmHJSF
 
                         '保存 tb_kc
                         Dim dvKC As New DataView
-                        dvKC = SelectView("select * from tb_kc where 药品编码=? and 批号=?", BRID.ToString, PH.Trim)
+                        dvKC = SelectView("select * from tb_kc where 药品编码=? and 批号=? and 进价=?", BRID.ToString, PH.Trim, CType(JJ.Trim, Double))
 
                         '将库存数量实时更新
                         Dim DJ, XJ1, SL, zxm As Double
                         Dim sqlkc As String, sqlkc1 As Double, sqlkc2 As Double
-                        ' When no stock row matches this code and batch, the charge is still
-                        ' recorded but nothing is deducted.
+                        ' When no stock row matches this code, batch and cost price, the charge is
+                        ' still recorded but nothing is deducted.
                         If dvKC.Table.Rows.Count > 0 Then
                             DJ = CType(dvKC(0)("进价"), Double)
                             XJ1 = CType(dvKC(0)("售价"), Double)
@@ -152,7 +152,7 @@ Partial Public Class FrmHJSF
                             ' 31.968 is stored as 31.97.
                             sqlkc1 = CDbl(Format$(Double.Parse(CStr(DJ * zxm)), "f"))
                             sqlkc2 = CDbl(Format$(Double.Parse(CStr(XJ1 * zxm)), "f"))
-                            sqlkc = "UPDATE tb_kc SET 库存数量=?,进价金额=?,售价金额=? Where 药品编码=? and 批号=?"
+                            sqlkc = "UPDATE tb_kc SET 库存数量=?,进价金额=?,售价金额=? Where 药品编码=? and 批号=? and 进价=?"
                             cmd.CommandText = sqlkc
                             cmd.Parameters.Clear()
                             cmd.Parameters.AddWithValue("@库存数量", zxm.ToString)
@@ -160,6 +160,7 @@ Partial Public Class FrmHJSF
                             cmd.Parameters.AddWithValue("@售价金额", sqlkc2.ToString)
                             cmd.Parameters.AddWithValue("@药品编码", BRID.Trim)
                             cmd.Parameters.AddWithValue("@批号", PH.Trim)
+                            cmd.Parameters.AddWithValue("@进价", CType(JJ.Trim, Double))
                             cmd.ExecuteNonQuery()
                         End If
 

@@ -111,6 +111,19 @@ Public Class HJSFTests
     End Sub
 
     <Fact>
+    Public Sub ASaleTakesStockOffTheRowOfItsBatchAndCostPriceOnly()
+        Dim file As String = Ui.NewDatabase(Seed.Concat({
+            "INSERT INTO tb_kc ([药品编码],[项目种类],[项目类型],[药品名称],[助记码],[批号],[进价],[售价],[库存数量]) VALUES ('Y001',1,1,'阿莫西林胶囊','amxl','P1',9,12.5,50)"}).ToArray())
+        Ui.AnswerMessages(DialogResult.No)
+        OnForm(Sub(f)
+                   PatientAndDoctor(f)
+                   Stage(f, 2, "5")
+                   f.tbnSave.PerformClick()
+               End Sub)
+        Assert.Equal("100.0,45.0", Ui.Scalar(file, "SELECT group_concat(库存数量) FROM (SELECT 库存数量 FROM tb_kc WHERE 药品编码='Y001' ORDER BY 进价)"))
+    End Sub
+
+    <Fact>
     Public Sub ADrugWhoseStockRowIsGoneIsRefusedWithTheQuantityOrWithATypedPrice()
         Dim file As String = Ui.NewDatabase(Seed)
         Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.OK)
