@@ -76,7 +76,7 @@ Partial Class FrmHJSF
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.tlbName = New System.Windows.Forms.ToolStripLabel()
         Me.tsbName = New System.Windows.Forms.ToolStripTextBox()
-        Me.tsbPhoto = New System.Windows.Forms.ToolStripButton()
+        Me.tsbBR = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.tlbTitle = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
@@ -598,7 +598,7 @@ Partial Class FrmHJSF
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tlbName, Me.tsbName, Me.tsbPhoto, Me.ToolStripSeparator3, Me.tlbTitle, Me.ToolStripSeparator1, Me.tsbYP, Me.tsbJY, Me.ToolStripSeparator2, Me.tsbClear, Me.tsbDel, Me.ToolStripSeparator7, Me.tsbExit})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tlbName, Me.tsbName, Me.tsbBR, Me.ToolStripSeparator3, Me.tlbTitle, Me.ToolStripSeparator1, Me.tsbYP, Me.tsbJY, Me.ToolStripSeparator2, Me.tsbClear, Me.tsbDel, Me.ToolStripSeparator7, Me.tsbExit})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(913, 25)
@@ -618,14 +618,14 @@ Partial Class FrmHJSF
         Me.tsbName.Name = "tsbName"
         Me.tsbName.Size = New System.Drawing.Size(100, 25)
         '
-        'tsbPhoto
+        'tsbBR
         '
-        Me.tsbPhoto.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbPhoto.Image = CType(resources.GetObject("tsbPhoto.Image"), System.Drawing.Image)
-        Me.tsbPhoto.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbPhoto.Name = "tsbPhoto"
-        Me.tsbPhoto.Size = New System.Drawing.Size(23, 22)
-        Me.tsbPhoto.Text = "选择病人"
+        Me.tsbBR.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbBR.Image = CType(resources.GetObject("tsbBR.Image"), System.Drawing.Image)
+        Me.tsbBR.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbBR.Name = "tsbBR"
+        Me.tsbBR.Size = New System.Drawing.Size(23, 22)
+        Me.tsbBR.Text = "选择病人"
         '
         'ToolStripSeparator3
         '
@@ -1039,7 +1039,7 @@ Partial Class FrmHJSF
     Friend WithEvents tsbClose As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsbDel As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsbExit As System.Windows.Forms.ToolStripButton
-    Friend WithEvents tsbPhoto As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbBR As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsmAll As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmDel As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmSX As System.Windows.Forms.ToolStripMenuItem

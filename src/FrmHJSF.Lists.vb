@@ -3,7 +3,7 @@ Partial Public Class FrmHJSF
 
     Friend WithEvents tbKS As System.Windows.Forms.TextBox
 
-    Private Sub dgdgoodBR_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdgoodBR.KeyPress
+    Private Sub dgdgoodBR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdgoodBR.KeyPress
         Try
             Dim i As Integer = EnterRow
             If e.KeyChar = Chr(13) And (i < dgdgoodBR.Rows.Count) Then
@@ -122,7 +122,7 @@ Partial Public Class FrmHJSF
             OleCon.Close()
         End Try
     End Sub
-    Private Sub dgdGoodYS_CellDoubleClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdGoodYS.CellDoubleClick
+    Private Sub dgdGoodYS_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdGoodYS.CellDoubleClick
         Try
             Dim i As Integer = dgdGoodYS.CurrentCell.RowIndex
             tbDoctor.Text = dv(i)("姓名")
@@ -133,7 +133,7 @@ Partial Public Class FrmHJSF
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub dgdGoodYS_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdGoodYS.KeyPress
+    Private Sub dgdGoodYS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdGoodYS.KeyPress
         Dim i As Integer = EnterRow
         If e.KeyChar = Chr(13) And (i < dgdGoodYS.Rows.Count) Then
             tbDoctor.Text = dv(i)("姓名")
@@ -190,7 +190,7 @@ Partial Public Class FrmHJSF
         End If
     End Sub
     ''' <summary>
-    ''' Empties the whole temp list after confirmation. btnAllDel and tbnClear route here, so they
+    ''' Empties the whole temp list after confirmation. tsbClear and tbnClear route here, so they
     ''' share the same prompt.
     ''' </summary>
     Private Sub tsmAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmAll.Click
@@ -230,7 +230,7 @@ Partial Public Class FrmHJSF
     Private Sub tsmSX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSX.Click
         BindDg()
     End Sub
-    Private Sub btnAllDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClear.Click
+    Private Sub tsbClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClear.Click
         tsmAll_Click(Nothing, Nothing)
     End Sub
     Private Sub chkJG_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkJG.CheckedChanged
@@ -491,14 +491,14 @@ Partial Public Class FrmHJSF
     ''' <summary>
     ''' Popup lists hide as soon as they lose focus, so a pick must happen while the grid has focus.
     ''' </summary>
-    Private Sub dgdgoodBR_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgdgoodBR.LostFocus
+    Private Sub dgdgoodBR_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgdgoodBR.LostFocus
         Try
             dgdgoodBR.Visible = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub tsbPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPhoto.Click
+    Private Sub tsbBR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbBR.Click
         Try
             ' As with the doctor list, LIKE '%' lists every patient with a non-null 拼音码, here in
             ' 编码 order.

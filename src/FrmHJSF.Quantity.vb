@@ -225,7 +225,7 @@ Partial Public Class FrmHJSF
     Private Sub dgdGoodYS_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgdGoodYS.LostFocus
         dgdGoodYS.Visible = False
     End Sub
-    Private Sub cbbLX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tscFS.KeyPress
+    Private Sub tscFS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tscFS.KeyPress
         Dim dYH As Double
         ' Enter fills the paid amount only while it is empty, so an amount already entered is
         ' kept.
@@ -239,7 +239,7 @@ Partial Public Class FrmHJSF
             End If
         End If
     End Sub
-    Private Sub cbbLX_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscFS.SelectedIndexChanged
+    Private Sub tscFS_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tscFS.SelectedIndexChanged
         Dim dYH As Double
         If Me.tscFS.Text = "打折优惠" Then
             If Double.TryParse(InputBox("请输入优惠后金额：", "优惠打折"), dYH) Then Me.tbSS.Text = Format(dYH, "f")

@@ -14,7 +14,7 @@ Partial Public Class FrmHJSF
     ''' Saves the staged items in tb_temp as one receipt in tb_sf. Patient, doctor, at least one
     ''' item and a paid amount are required, and each check returns before anything is written.
     ''' </summary>
-    Private Sub btnBZ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbnSave.Click
+    Private Sub tbnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbnSave.Click
         Dim YesNo As Boolean = True '检查是否录入收费
         If tbBRPY.Text.Trim = String.Empty Then
             MessageBox.Show("病人信息不能为空!", "启新软件", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -308,7 +308,7 @@ Partial Public Class FrmHJSF
     ''' <summary>
     ''' Rebuilds the invoice of the last saved receipt and opens it in FrmFLFP.
     ''' </summary>
-    Private Sub btnCXDY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbnReturn.Click
+    Private Sub tbnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbnReturn.Click
         If MessageBox.Show("是否重新打印发票?", "打印", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
             Dim dtShow As New DataTable
             Dim dsShow As New DataSet
@@ -382,7 +382,7 @@ Partial Public Class FrmHJSF
         End Using
     End Function
 
-    Private Sub dgdGoodInfo_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
+    Private Sub dgvInfo_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
         ' Row index 0 is drawn as "1", offset 15 and 4 pixels from the row's top-left corner.
         Dim strRowNumber As String = (e.RowIndex + 1.ToString(System.Globalization.CultureInfo.CurrentUICulture))
 

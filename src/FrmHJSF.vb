@@ -434,7 +434,7 @@ Partial Public Class FrmHJSF
     '拼音码框回车打开病人、医生、项目列表
     Private Sub tbPY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbBRPY.KeyPress, tbDoctor.KeyPress, tbXMPY.KeyPress
         If e.KeyChar = Chr(13) Then
-            If sender Is tbBRPY Then tsbPhoto_Click(Nothing, Nothing)
+            If sender Is tbBRPY Then tsbBR_Click(Nothing, Nothing)
             If sender Is tbDoctor Then btnYS_Click(Nothing, Nothing)
             If sender Is tbXMPY Then btnXM_Click(Nothing, Nothing)
         End If

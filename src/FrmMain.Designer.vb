@@ -48,7 +48,7 @@ Partial Class FrmMain
         Me.日报月报ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.项目损耗ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.药品消耗ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.收费项目收款统计ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.医生工作统计ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.查询销售记录ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -114,7 +114,7 @@ Partial Class FrmMain
         Me.tpTools = New System.Windows.Forms.TabPage()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.WebBrowser2 = New System.Windows.Forms.WebBrowser()
-        Me.btnOpction = New System.Windows.Forms.Button()
+        Me.btnOption = New System.Windows.Forms.Button()
         Me.btnBak = New System.Windows.Forms.Button()
         Me.btnKS = New System.Windows.Forms.Button()
         Me.btnDoctor = New System.Windows.Forms.Button()
@@ -283,7 +283,7 @@ Partial Class FrmMain
         '
         '统计查询VToolStripMenuItem
         '
-        Me.统计查询VToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.日报月报ToolStripMenuItem, Me.项目损耗ToolStripMenuItem, Me.药品消耗ToolStripMenuItem, Me.ToolStripMenuItem12, Me.ToolStripSeparator1, Me.医生工作统计ToolStripMenuItem, Me.查询销售记录ToolStripMenuItem, Me.废票查询ToolStripMenuItem, Me.收费查询ToolStripMenuItem, Me.废票查询ToolStripMenuItem1, Me.ToolStripMenuItem4, Me.进销存一览ToolStripMenuItem, Me.缺货有效期ToolStripMenuItem, Me.待购药品统计ToolStripMenuItem})
+        Me.统计查询VToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.日报月报ToolStripMenuItem, Me.项目损耗ToolStripMenuItem, Me.药品消耗ToolStripMenuItem, Me.收费项目收款统计ToolStripMenuItem, Me.ToolStripSeparator1, Me.医生工作统计ToolStripMenuItem, Me.查询销售记录ToolStripMenuItem, Me.废票查询ToolStripMenuItem, Me.收费查询ToolStripMenuItem, Me.废票查询ToolStripMenuItem1, Me.ToolStripMenuItem4, Me.进销存一览ToolStripMenuItem, Me.缺货有效期ToolStripMenuItem, Me.待购药品统计ToolStripMenuItem})
         Me.统计查询VToolStripMenuItem.Name = "统计查询VToolStripMenuItem"
         Me.统计查询VToolStripMenuItem.Size = New System.Drawing.Size(89, 20)
         Me.统计查询VToolStripMenuItem.Text = "统计查询((&V)"
@@ -306,11 +306,11 @@ Partial Class FrmMain
         Me.药品消耗ToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.药品消耗ToolStripMenuItem.Text = "药品毛利统计"
         '
-        'ToolStripMenuItem12
+        '收费项目收款统计ToolStripMenuItem
         '
-        Me.ToolStripMenuItem12.Name = "ToolStripMenuItem12"
-        Me.ToolStripMenuItem12.Size = New System.Drawing.Size(166, 22)
-        Me.ToolStripMenuItem12.Text = "收费项目收款统计"
+        Me.收费项目收款统计ToolStripMenuItem.Name = "收费项目收款统计ToolStripMenuItem"
+        Me.收费项目收款统计ToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.收费项目收款统计ToolStripMenuItem.Text = "收费项目收款统计"
         '
         'ToolStripSeparator1
         '
@@ -716,7 +716,7 @@ Partial Class FrmMain
         '
         Me.tpTools.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
         Me.tpTools.Controls.Add(Me.Panel2)
-        Me.tpTools.Controls.Add(Me.btnOpction)
+        Me.tpTools.Controls.Add(Me.btnOption)
         Me.tpTools.Controls.Add(Me.btnBak)
         Me.tpTools.Controls.Add(Me.btnKS)
         Me.tpTools.Controls.Add(Me.btnDoctor)
@@ -748,14 +748,14 @@ Partial Class FrmMain
         Me.WebBrowser2.TabIndex = 0
         Me.WebBrowser2.Url = New System.Uri("http://www.clinicsoft.example/news/mzsf.htm", System.UriKind.Absolute)
         '
-        'btnOpction
+        'btnOption
         '
-        Me.btnOpction.Image = CType(resources.GetObject("btnOpction.Image"), System.Drawing.Image)
-        Me.btnOpction.Location = New System.Drawing.Point(1, 328)
-        Me.btnOpction.Name = "btnOpction"
-        Me.btnOpction.Size = New System.Drawing.Size(122, 33)
-        Me.btnOpction.TabIndex = 14
-        Me.btnOpction.UseVisualStyleBackColor = True
+        Me.btnOption.Image = CType(resources.GetObject("btnOption.Image"), System.Drawing.Image)
+        Me.btnOption.Location = New System.Drawing.Point(1, 328)
+        Me.btnOption.Name = "btnOption"
+        Me.btnOption.Size = New System.Drawing.Size(122, 33)
+        Me.btnOption.TabIndex = 14
+        Me.btnOption.UseVisualStyleBackColor = True
         '
         'btnBak
         '
@@ -1038,7 +1038,7 @@ Partial Class FrmMain
     Friend WithEvents 日报月报ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 项目损耗ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 药品消耗ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 收费项目收款统计ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 医生工作统计ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 查询销售记录ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1104,7 +1104,7 @@ Partial Class FrmMain
     Friend WithEvents tpTools As System.Windows.Forms.TabPage
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
-    Friend WithEvents btnOpction As System.Windows.Forms.Button
+    Friend WithEvents btnOption As System.Windows.Forms.Button
     Friend WithEvents btnBak As System.Windows.Forms.Button
     Friend WithEvents btnKS As System.Windows.Forms.Button
     Friend WithEvents btnDoctor As System.Windows.Forms.Button

@@ -97,7 +97,7 @@ Public Class FrmMain
         frm.Show()
     End Sub
 
-    Private Sub 系统选项ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统选项ToolStripMenuItem.Click, btnOpction.Click
+    Private Sub 系统选项ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统选项ToolStripMenuItem.Click, btnOption.Click
         Dim frm As New FrmOption
         frm.ShowDialog()
     End Sub
@@ -108,7 +108,7 @@ Public Class FrmMain
         frm.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
+    Private Sub 收费项目收款统计ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 收费项目收款统计ToolStripMenuItem.Click
         Dim frm As New FrmSFTJ
         frm.MdiParent = Me
         frm.Show()

@@ -47,7 +47,7 @@ Public Class StatTests
     <Fact>
     Public Sub ItemStatisticsListEveryChargedLineWithTheirTotal()
         Dim rows As Integer, total As Object = Nothing, report As String = Nothing
-        Dim messages As List(Of String) = Open(Of FrmSFTJ)(Function(f) f.ToolStripMenuItem12,
+        Dim messages As List(Of String) = Open(Of FrmSFTJ)(Function(f) f.收费项目收款统计ToolStripMenuItem,
                                                             Sub(s)
                                                                 rows = s.dgvInfo.Rows.Count
                                                                 total = s.dgvInfo.Rows(rows - 1).Cells("售价金额").Value
