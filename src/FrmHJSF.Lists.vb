@@ -6,14 +6,14 @@ Partial Public Class FrmHJSF
     Private Sub dgdgoodBR_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdgoodBR.KeyPress
         Try
             Dim i As Integer = EnterRow
-            If e.KeyChar = Chr(13) And (i < dgdgoodBR.Rows.Count) Then
+            If e.KeyChar = ChrW(Keys.Enter) And (i < dgdgoodBR.Rows.Count) Then
                 tbBRID.Text = dv(i)("编码")
                 tbBRPY.Text = dv(i)("姓名")
                 dgdgoodBR.Visible = False
                 tbDoctor.Focus()
                 '自动把处方导入
                 If chkCF.Checked = True Then
-                    Dim dv_ As New DataView
+                    Dim dv_ As DataView
                     ' An aggregate always returns exactly one row, so dv_(0) exists even for a new
                     ' patient. With no earlier bill the max is DBNull, which the next check uses
                     ' to skip the import.
@@ -31,9 +31,9 @@ Partial Public Class FrmHJSF
                             ' Tables.Clear removes the DataTables themselves, while the other
                             ' paths call ds.Clear, which only removes their rows.
                             ds.Tables.Clear()
-                            Dim dv1 As New DataView
+                            Dim dv1 As DataView
                             dv1 = SelectView("select * from tb_sf where 病人id=? and 病人姓名=? and 票据号=?", tbBRID.Text.Trim, tbBRPY.Text.Trim, dv_(0)("票据号").ToString)
-                            Dim dv2 As New DataView
+                            Dim dv2 As DataView
                             For i = 0 To dv1.Count - 1
                                 ' Kind 1 lines are re-checked against current stock for the same
                                 ' code, batch and cost price. A line is copied only when its old
@@ -135,7 +135,7 @@ Partial Public Class FrmHJSF
     End Sub
     Private Sub dgdGoodYS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdGoodYS.KeyPress
         Dim i As Integer = EnterRow
-        If e.KeyChar = Chr(13) And (i < dgdGoodYS.Rows.Count) Then
+        If e.KeyChar = ChrW(Keys.Enter) And (i < dgdGoodYS.Rows.Count) Then
             tbDoctor.Text = dv(i)("姓名")
             tbKS.Text = dv(i)("科室")
             dgdGoodYS.Visible = False
@@ -144,10 +144,8 @@ Partial Public Class FrmHJSF
     End Sub
     Private Sub tsmDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmDel.Click, tsbDel.Click, dgvInfo.CellDoubleClick
         If dgvInfo.Rows.Count > 1 Then
-            Dim i As Integer = 0
-            i = dgvInfo.CurrentCell.RowIndex
+            Dim i As Integer = dgvInfo.CurrentCell.RowIndex
             Try
-                Dim da As New OleDb.OleDbDataAdapter
                 If i < (dgvInfo.Rows.Count - 1) And MessageBox.Show("你确认要删除此药品记录吗？", "启新软件", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                     ' Lines are matched on name, batch and cost price, so every temp line sharing
                     ' those three values is removed at once. Two service lines for the same item
@@ -196,7 +194,6 @@ Partial Public Class FrmHJSF
     Private Sub tsmAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmAll.Click
         If dgvInfo.Rows.Count > 1 Then
             Try
-                Dim da As New OleDb.OleDbDataAdapter
                 If MessageBox.Show("你确认要清空正在收费的所有药品记录吗？", "启新软件", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                     Dim str As String = "delete from tb_temp"
                     Dim Cm As New OleDb.OleDbCommand
@@ -263,8 +260,8 @@ Partial Public Class FrmHJSF
     ''' </summary>
     Private Sub tbPrice_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbPrice.KeyPress
         Try
-            If e.KeyChar <> Chr(8) Then
-                If e.KeyChar <> Chr(13) Then
+            If e.KeyChar <> ChrW(Keys.Back) Then
+                If e.KeyChar <> ChrW(Keys.Enter) Then
                     If e.KeyChar <> "-" Then
                         If e.KeyChar <> "." Then
                             If Not (e.KeyChar >= "0" And e.KeyChar <= "9") Then
@@ -279,7 +276,7 @@ Partial Public Class FrmHJSF
             ' Enter adds a line only when a quantity has been entered. tsbYP and tsbJY are kept
             ' mutually exclusive by their click handlers, so only one of the two branches below
             ' runs.
-            If e.KeyChar = Chr(13) And tbNm.Text.Trim <> String.Empty Then
+            If e.KeyChar = ChrW(Keys.Enter) And tbNm.Text.Trim <> String.Empty Then
                 If tsbYP.Checked Then
                     ' The warning defaults to No, so an extra Enter keeps the price for editing
                     ' instead of selling below cost.
@@ -290,7 +287,7 @@ Partial Public Class FrmHJSF
                             Exit Sub
                         End If
                     End If
-                    Dim dv_ As New DataView
+                    Dim dv_ As DataView
                     ' The stock row is found by type, code, batch and cost price, the same key the
                     ' prescription import uses.
                     dv_ = SelectView("select * from tb_kc where 项目类型=? and 药品编码=? and 批号=? and 进价=?", Convert.ToDouble(tbLX.Text.Trim), tbID.Text.Trim, tbPH.Text.Trim, Convert.ToDouble(tbJJ.Text.Trim))
@@ -346,7 +343,7 @@ Partial Public Class FrmHJSF
                 End If
                 If tsbJY.Checked Then
                     If tbPrice.Text.Trim <> String.Empty Then
-                        Dim i_No As Integer = 0
+                        Dim i_No As Integer
                         ' The next number is computed first but written back only after the insert
                         ' succeeds, so a failed insert leaves tbNo unchanged. tbNo must hold a
                         ' number, or the addition throws and the catch shows the message.
@@ -418,8 +415,7 @@ Partial Public Class FrmHJSF
                 ' dataView built with the same filter. Only items with stock above zero are
                 ' offered.
                 dv = db.RunSelectOle("select * from tb_kc where (助记码 like '%' or 条形码 like '%') and 库存数量 > 0 ")
-                Dim dataView As New DataView
-                dataView = db.RunSelectOle("select 药品名称,规格,单位,产地,售价,库存数量 as 库存,有效期 from tb_kc where (助记码 like '%' or 条形码 like '%') and 库存数量 > 0")
+                Dim dataView As DataView = db.RunSelectOle("select 药品名称,规格,单位,产地,售价,库存数量 as 库存,有效期 from tb_kc where (助记码 like '%' or 条形码 like '%') and 库存数量 > 0")
                 If dv.Table.Rows.Count >= 1 Then
                     dgdGoodXM.Visible = True
                     dgdGoodXM.DataSource = dataView
@@ -437,8 +433,7 @@ Partial Public Class FrmHJSF
             If tsbJY.Checked Then
                 ' Only kind 2 entries of tb_yp are offered in service mode.
                 dv = db.RunSelectOle("select * from tb_yp where 拼音码 like '%' and 项目种类=2")
-                Dim dataView As New DataView
-                dataView = db.RunSelectOle("select 编号,项目名称,规格,单位,售价 from tb_yp where 拼音码 like '%'and 项目种类=2")
+                Dim dataView As DataView = db.RunSelectOle("select 编号,项目名称,规格,单位,售价 from tb_yp where 拼音码 like '%'and 项目种类=2")
                 If dv.Table.Rows.Count >= 1 Then
                     dgdGoodXM.Visible = True
                     dgdGoodXM.DataSource = dataView

@@ -119,7 +119,6 @@ Partial Public Class FrmHJSF
 
 
                             Dim number As Integer
-                            number = 0
                             ' The item counter moves on only for service items and only once the
                             ' insert has run.
                             number = tbNo.Text + 1
@@ -171,10 +170,10 @@ Partial Public Class FrmHJSF
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If MessageBox.Show("是否重新打印发票?", "打印", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
-            Dim dt As New DataTable
+            Dim dt As DataTable
             ' These locals shadow the form's fields, so reprinting leaves the current bill's data
             ' untouched.
-            Dim ds As New DataSet
+            Dim ds As DataSet
             Dim db As New DataBase
             ' The '-1' is applied by the database to the number in lblNo, so the reprint is the
             ' invoice before the one shown, e.g. 1005 gives 1004. One row comes back per item
@@ -183,7 +182,7 @@ Partial Public Class FrmHJSF
             dt = ds.Tables(0)
             Try
 
-                Dim dv As New DataView
+                Dim dv As DataView
                 Dim tbtemp As New DataTable
                 tbtemp.Columns.Add("票据号")
                 tbtemp.Columns.Add("项目名称")

@@ -51,7 +51,6 @@ Partial Public Class FrmHJSF
             cmd1.CommandText = sql
             OleAda.SelectCommand = cmd1
             dssf = New DataSet
-            dssf.Clear()
             Try
                 OleAda.Fill(dssf)
                 '将信息写入收费表tb_sf
@@ -82,7 +81,6 @@ Partial Public Class FrmHJSF
                     ' recorded. Rows of any other kind are skipped entirely.
                     If zxmlx = 1 Then
                         '判断是西药 ..........................................................................................
-                        zxmlx = CType(dssf.Tables(0).Rows(I).Item("项目种类"), String)
                         BRID = CType(dssf.Tables(0).Rows(I).Item("id"), String)
                         XMMC = CType(dssf.Tables(0).Rows(I).Item("项目名称"), String)
 
@@ -103,8 +101,8 @@ Partial Public Class FrmHJSF
 
                         cmd.CommandText = sql
                         cmd.Parameters.Clear()
-                        cmd.Parameters.AddWithValue("@票据号", lblNo.Text.Trim.ToString)
-                        cmd.Parameters.AddWithValue("@病人id", tbBRID.Text.Trim.ToString)
+                        cmd.Parameters.AddWithValue("@票据号", lblNo.Text.Trim)
+                        cmd.Parameters.AddWithValue("@病人id", tbBRID.Text.Trim)
                         cmd.Parameters.AddWithValue("@病人姓名", tbBRPY.Text.Trim)
                         cmd.Parameters.AddWithValue("@医生姓名", tbDoctor.Text.Trim)
                         cmd.Parameters.AddWithValue("@项目种类", zxmlx.Trim)
@@ -133,8 +131,7 @@ Partial Public Class FrmHJSF
                         TJid = Nothing
 
                         '保存 tb_kc
-                        Dim dvKC As New DataView
-                        dvKC = SelectView("select * from tb_kc where 药品编码=? and 批号=? and 进价=?", BRID.ToString, PH.Trim, CType(JJ.Trim, Double))
+                        Dim dvKC As DataView = SelectView("select * from tb_kc where 药品编码=? and 批号=? and 进价=?", BRID, PH.Trim, CType(JJ.Trim, Double))
 
                         '将库存数量实时更新
                         Dim DJ, XJ1, SL, zxm As Double
@@ -150,8 +147,8 @@ Partial Public Class FrmHJSF
                             zxm = SL - CType(Num, Double)
                             ' Formatting with "f" rounds to two decimals, e.g. 进价 0.333 × 96 =
                             ' 31.968 is stored as 31.97.
-                            sqlkc1 = CDbl(Format$(Double.Parse(CStr(DJ * zxm)), "f"))
-                            sqlkc2 = CDbl(Format$(Double.Parse(CStr(XJ1 * zxm)), "f"))
+                            sqlkc1 = CDbl(Format$(DJ * zxm, "f"))
+                            sqlkc2 = CDbl(Format$(XJ1 * zxm, "f"))
                             sqlkc = "UPDATE tb_kc SET 库存数量=?,进价金额=?,售价金额=? Where 药品编码=? and 批号=? and 进价=?"
                             cmd.CommandText = sqlkc
                             cmd.Parameters.Clear()
@@ -169,7 +166,6 @@ Partial Public Class FrmHJSF
 
                     '''**********判断是中药***********************
                     If zxmlx = 2 Then
-                        zxmlx = CType(dssf.Tables(0).Rows(I).Item("项目种类"), String)
                         BRID = CType(dssf.Tables(0).Rows(I).Item("id"), String)
                         XMMC = CType(dssf.Tables(0).Rows(I).Item("项目名称"), String)
                         XMGG = CType(dssf.Tables(0).Rows(I).Item("规格"), String)
@@ -185,8 +181,8 @@ Partial Public Class FrmHJSF
                         sql = "INSERT INTO tb_sf (票据号,病人id,病人姓名,医生姓名,项目种类,项目类型,项目ID,项目名称,项目规格,单位,批号,数量,进价,销价,进价金额,单项累计,总金额,实收金额,收费类型,收费日期,收费员,统计标致) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
                         cmd.CommandText = sql
                         cmd.Parameters.Clear()
-                        cmd.Parameters.AddWithValue("@票据号", lblNo.Text.Trim.ToString)
-                        cmd.Parameters.AddWithValue("@病人id", tbBRID.Text.Trim.ToString)
+                        cmd.Parameters.AddWithValue("@票据号", lblNo.Text.Trim)
+                        cmd.Parameters.AddWithValue("@病人id", tbBRID.Text.Trim)
                         cmd.Parameters.AddWithValue("@病人姓名", tbBRPY.Text.Trim)
                         cmd.Parameters.AddWithValue("@医生姓名", tbDoctor.Text.Trim)
                         cmd.Parameters.AddWithValue("@项目种类", zxmlx.Trim)
@@ -254,11 +250,9 @@ Partial Public Class FrmHJSF
         tbHJ.Text = ""
 
 
-        Dim dtShow As New DataTable
+        Dim dtShow As DataTable
         Dim dsShow As New DataSet
-        Dim DbShows As New DataBase
         If MessageBox.Show("收费成功，是否打印发票?", "打印", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-            dsShow = New DataSet
             ' Reads receipt lblNo − 1, so a label showing 1005 prints receipt 1004; lblNo must
             ' already show the next number at this point. Grouping by 项目类型 gives one invoice line
             ' per type, so rows of 3.00 and 5.50 of one type become one 8.50 line. max() is used
@@ -266,7 +260,7 @@ Partial Public Class FrmHJSF
             dsShow.Tables.Add(SelectView("select max(票据号) as 票据号,max(病人姓名) as 病人姓名,max(项目类型) as 项目名称,sum(单项累计) as 金额,max(实收金额) as 实收金额,max(收费员) as 收费员,max(收费日期) as 收费日期 from tb_sf where 票据号=?-1 group by 项目类型", lblNo.Text.Trim).Table)
             dtShow = dsShow.Tables(0)
             Try
-                Dim dvxm As New DataView
+                Dim dvxm As DataView
                 Dim xmlbid As String
                 Dim dtxm As New DataTable
                 dtxm.Columns.Add("票据号")
@@ -310,20 +304,19 @@ Partial Public Class FrmHJSF
     ''' </summary>
     Private Sub tbnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbnReturn.Click
         If MessageBox.Show("是否重新打印发票?", "打印", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-            Dim dtShow As New DataTable
+            Dim dtShow As DataTable
             Dim dsShow As New DataSet
             Dim DbShows As New DataBase
-            dsShow = New DataSet
             ' Uses the same grouping as after a save: one line per item type of receipt lblNo − 1,
             ' but without the patient name.
             dsShow.Tables.Add(SelectView("select max(票据号) as 票据号,max(项目类型) as 项目名称,sum(单项累计) as 金额,max(实收金额) as 实收金额,max(收费员) as 收费员,max(收费日期) as 收费日期 from tb_sf where 票据号=?-1 group by 项目类型", lblNo.Text.Trim).Table)
             dtShow = dsShow.Tables(0)
             Try
-                Dim dvxm As New DataView
+                Dim dvxm As DataView
                 Dim xmlbid As String
                 Dim dtxm As New DataTable
-                Dim dvPrinttitle As New DataView
-                Dim dvPrintEnd As New DataView
+                Dim dvPrinttitle As DataView
+                Dim dvPrintEnd As DataView
                 dtxm.Columns.Add("票据号")
                 dtxm.Columns.Add("项目名称")
                 dtxm.Columns.Add("金额", GetType(Decimal))
@@ -410,7 +403,7 @@ Partial Public Class FrmHJSF
                 ''加载此病人最近一次的就诊信息
                 If chkCF.Checked = True Then
                     '先查询就诊记录
-                    Dim dvHZCF As New DataView
+                    Dim dvHZCF As DataView
                     ' The highest receipt number is taken as the latest visit, and both ID and
                     ' name must match. With no earlier visit the max is DBNull and nothing is
                     ' loaded.
@@ -429,8 +422,8 @@ Partial Public Class FrmHJSF
                             ds.Tables.Clear()
                             '再添加
                             '1.将此病人上次就诊的收费项目插入tb_temp表
-                            Dim Dv1 As New DataView
-                            Dim Dv2 As New DataView
+                            Dim Dv1 As DataView
+                            Dim Dv2 As DataView
                             Dv1 = SelectView("select * from tb_sf where 病人id=? and 病人姓名=? and 票据号=?", tbBRID.Text.Trim, tbBRPY.Text.Trim, dvHZCF(0)("票据号").ToString)
                             For I As Integer = 0 To Dv1.Count - 1
                                 ' A Western drug is copied only when stock with the same code,

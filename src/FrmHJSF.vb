@@ -121,7 +121,6 @@ Partial Public Class FrmHJSF
         My.Computer.Audio.Play(Path.GetDirectoryName(Application.ExecutablePath) & "\Sounds\总计.wav")
         Thread.Sleep(1800)
         For intCount As Integer = 1 To Me.tbSS.Text.Length
-            Str = ""   '初始化字符串
             Str = Mid(Me.tbSS.Text, intCount, 1)
             '处理中间的零，四位数都为0或旁边有零
 
@@ -319,37 +318,33 @@ Partial Public Class FrmHJSF
             End If
             If ds.Tables(0).Rows.Count > 0 Then
                 Dim hj As Double = ds.Tables(0).Compute("sum(单项累计)", "")
-                Me.tbHJ.Text = Format(Double.Parse(hj), "f")
+                Me.tbHJ.Text = Format(hj, "f")
                 Me.tbSS.Text = Me.tbHJ.Text
             End If
             Me.tscFS.SelectedIndex = 0
 
-            Dim dvDJ As New DataView  '定义DataView类型变量dvDJ
-            dvDJ = db.RunSelectOle("select 内容 from tb_system where 项目='录入单价'")             '查询录入单价设置
+            Dim dvDJ As DataView = db.RunSelectOle("select 内容 from tb_system where 项目='录入单价'")             '查询录入单价设置
             If dvDJ(0)("内容") = 1 Then
                 chkJG.Checked = True
             Else
                 chkJG.Checked = False
             End If
 
-            Dim dvYY As New DataView  '定义DataView类型变量dvYY
-            dvYY = db.RunSelectOle("select 内容 from tb_system where 项目='语音播报'")             '查询语音播报设置
+            Dim dvYY As DataView = db.RunSelectOle("select 内容 from tb_system where 项目='语音播报'")             '查询语音播报设置
             If dvYY(0)("内容") = 1 Then
                 chkYY.Checked = True
             Else
                 chkYY.Checked = False
             End If
 
-            Dim dvtemp As New DataView  '定义DataView类型变量dvtemp
-            dvtemp = db.RunSelectOle("select 内容 from tb_system where 项目='处方导入'")             '查询处方导入设置
+            Dim dvtemp As DataView = db.RunSelectOle("select 内容 from tb_system where 项目='处方导入'")             '查询处方导入设置
             If dvtemp(0)("内容") = 1 Then
                 chkCF.Checked = True
             Else
                 chkCF.Checked = False
             End If
 
-            Dim dvMX As New DataView  '定义DataView类型变量dvMX
-            dvMX = db.RunSelectOle("select 内容 from tb_system where 项目='打印明细'")             '查询打印明细设置
+            Dim dvMX As DataView = db.RunSelectOle("select 内容 from tb_system where 项目='打印明细'")             '查询打印明细设置
             If dvMX(0)("内容") = 1 Then
                 chkMX.Checked = True
                 blnMX = True
@@ -433,7 +428,7 @@ Partial Public Class FrmHJSF
 
     '拼音码框回车打开病人、医生、项目列表
     Private Sub tbPY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbBRPY.KeyPress, tbDoctor.KeyPress, tbXMPY.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             If sender Is tbBRPY Then tsbBR_Click(Nothing, Nothing)
             If sender Is tbDoctor Then btnYS_Click(Nothing, Nothing)
             If sender Is tbXMPY Then btnXM_Click(Nothing, Nothing)
@@ -445,7 +440,7 @@ Partial Public Class FrmHJSF
         XMPick(dgdGoodXM.CurrentCell.RowIndex)
     End Sub
     Private Sub dgdGoodXM_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgdGoodXM.KeyPress
-        If e.KeyChar = Chr(13) Then XMPick(EnterRow)
+        If e.KeyChar = ChrW(Keys.Enter) Then XMPick(EnterRow)
     End Sub
     Private Sub XMPick(ByVal i As Integer)
         Try

@@ -124,8 +124,7 @@ Public Class FrmOption
             sr2.Close()
             sr3.Close()
 
-            Dim myResult As DialogResult
-            myResult = MessageBox.Show("系统参数设置成功。重新启动软件后设置生效，是否重启？", "启新软件", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            Dim myResult As DialogResult = MessageBox.Show("系统参数设置成功。重新启动软件后设置生效，是否重启？", "启新软件", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             If myResult = Windows.Forms.DialogResult.Yes Then
                 Application.Restart()
             Else

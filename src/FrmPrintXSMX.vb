@@ -1,6 +1,4 @@
 Imports Microsoft.Reporting.WinForms
-Imports Microsoft.Office
-Imports System.Data.OleDb
 Public Class FrmPrintXSMX
     Dim db As New DataBase
     Dim dv As New DataView

@@ -30,7 +30,7 @@ Public Class FrmPrintYSTJ
 
 
             '要在工具栏上显示的报表的显示名称。 
-            Me.ReportViewer1.LocalReport.DisplayName = ("启新软件" + "医生工作统计表")
+            Me.ReportViewer1.LocalReport.DisplayName = "启新软件医生工作统计表"
             Me.ReportViewer1.RefreshReport()
 
         Catch ex As Exception

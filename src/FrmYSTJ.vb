@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Imports System.Globalization
-Imports System.Windows.Forms
 
 Public Class FrmYSTJ
     '医生工作统计
@@ -35,8 +34,7 @@ Public Class FrmYSTJ
     Private Sub dtAddCols()
         dt.Columns.Add("医生")
         dt.Columns.Add("合计", Type.GetType("System.Decimal"))
-        Dim dv1 As New DataView
-        dv1 = db.RunSelectOle("select lx from tb_yplx")
+        Dim dv1 As DataView = db.RunSelectOle("select lx from tb_yplx")
         If dv1.Count > 0 Then
             For i As Integer = 0 To dv1.Table.Rows.Count - 1
                 dt.Columns.Add(dv1.Item(i).Item("lx"), Type.GetType("System.Decimal"))
@@ -64,7 +62,7 @@ Public Class FrmYSTJ
         Try
             '查询
             dt.Clear()
-            Dim dvCount As New DataView, dv_lx As New DataView
+            Dim dvCount As DataView, dv_lx As DataView
             Dim _Row As DataRow = Nothing
             dv = db.RunSelectOle("SELECT 姓名 FROM tb_doctor ORDER BY ID")
             If dv.Count > 0 Then
