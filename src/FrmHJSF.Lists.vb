@@ -1,5 +1,4 @@
 Partial Public Class FrmHJSF
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents tbKS As System.Windows.Forms.TextBox
 

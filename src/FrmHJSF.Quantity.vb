@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 Imports _启新_门诊收费系统.DataBase
 
 Partial Public Class FrmHJSF
-    Inherits System.Windows.Forms.Form
 
     Dim OleCon As New OleDb.OleDbConnection(DataBase.oConn)
 

@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Partial Public Class FrmHJSF
-    Inherits System.Windows.Forms.Form
     Private OleAda As New OleDbDataAdapter
     Private TJid As Integer
     ' The save's transaction while it runs, so SelectView's lookups in the loop join it.

@@ -9,16 +9,16 @@ Public Class FrmPrint
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             ' The name must match the dataset in RptRKTJ.rdlc, and FrmRKCX.dtPrint must be filled
             ' before this form loads.
-            Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DsPrint_dtRKTJ", FrmRKCX.dtPrint))
+            Me.ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DsPrint_dtRKTJ", FrmRKCX.dtPrint))
 
             dv = db.RunSelectOle("select 内容 from tb_system where 项目='单位名称'")
             If dv.Count > 0 Then
                 ' Only the first matching row names the clinic.
-                Dim Title As New Microsoft.Reporting.WinForms.ReportParameter("Title", dv(0)("内容").ToString & "——药品入库统计表")
-                Me.ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {Title})
+                Dim Title As New ReportParameter("Title", dv(0)("内容").ToString & "——药品入库统计表")
+                Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {Title})
             Else
-                Dim Title As New Microsoft.Reporting.WinForms.ReportParameter("Title", "启新软件(试用版)药品入库统计表")
-                Me.ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {Title})
+                Dim Title As New ReportParameter("Title", "启新软件(试用版)药品入库统计表")
+                Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {Title})
             End If
             Me.ReportViewer1.LocalReport.DisplayName = "启新软件药品入库统计表"
             Me.ReportViewer1.RefreshReport()

@@ -11,7 +11,7 @@ Public Class FrmPrintYJZ
             ' "DsPrint_dtPTSF"; that name must match the dataset in RptPTSF.rdlc.
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             '在数据集文件中添加对数据源的引用
-            Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DsPrint_dtPTSF", FrmYJZ.dt))
+            Me.ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DsPrint_dtPTSF", FrmYJZ.dt))
 
 
             '在刷新报表时可以为其传递一个参数值。 

@@ -11,7 +11,7 @@ Public Class FrmPrintYPRK
             ' be filled before this form loads.
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             '在数据集文件中添加对数据源的引用
-            Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DsPrint_dtYPRK", FrmYPIn.dtPrint))
+            Me.ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DsPrint_dtYPRK", FrmYPIn.dtPrint))
 
             '在刷新报表时可以为其传递一个参数值。 
             '单位参数

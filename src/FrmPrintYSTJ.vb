@@ -13,7 +13,7 @@ Public Class FrmPrintYSTJ
         Try
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             '在数据集文件中添加对数据源的引用
-            Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DsPrint_医生工作统计", FrmYSTJ.dt))
+            Me.ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DsPrint_医生工作统计", FrmYSTJ.dt))
 
             '在刷新报表时可以为其传递一个参数值。 
             Dim Title As ReportParameter

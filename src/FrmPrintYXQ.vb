@@ -10,7 +10,7 @@ Public Class FrmPrintYXQ
             ' must match the dataset in RptYXQ.rdlc.
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             '在数据集文件中添加对数据源的引用
-            Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DsPrint_dtYXQ", FrmYXQ.dt))
+            Me.ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DsPrint_dtYXQ", FrmYXQ.dt))
 
             '在刷新报表时可以为其传递一个参数值。 
             Dim Title As ReportParameter
