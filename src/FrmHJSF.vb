@@ -126,7 +126,7 @@ Partial Public Class FrmHJSF
 
 #Region "处理中间的零，四位数都为0或旁边有零"
 
-            If Str = "0" And nMoney > 4 And intCount <= nMoney - 3 And Val(Mid(Me.tbSS.Text, intCount, nMoney - 2 - intCount)) = 0 Then
+            If Str = "0" And nMoney > 4 And intCount <= nMoney - 3 AndAlso Val(Mid(Me.tbSS.Text, intCount, nMoney - 2 - intCount)) = 0 Then
             Else
                 YYZH(Str)
                 Thread.Sleep(350)

@@ -99,6 +99,22 @@ Public Class HJSFTests
     End Sub
 
     <Fact>
+    Public Sub WithTheVoiceTickedABillIsSavedAndItsLinesCleared()
+        Dim file As String = Ui.NewDatabase(Seed)
+        Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.No)
+        OnForm(Sub(f)
+                   f.chkYY.Checked = True
+                   PatientAndDoctor(f)
+                   Stage(f, 0, "5")
+                   Assert.Equal("62.50", f.tbSS.Text)
+                   f.tbnSave.PerformClick()
+               End Sub)
+        Assert.Equal({"收费成功，是否打印发票?"}, messages)
+        Assert.Equal(0L, Ui.Scalar(file, "SELECT count(*) FROM tb_temp"))
+        Assert.Equal(1L, Ui.Scalar(file, "SELECT count(DISTINCT 票据号) FROM tb_sf"))
+    End Sub
+
+    <Fact>
     Public Sub AQuantityAboveTheStockIsRefusedAndTheWholeStockIsNot()
         Dim file As String = Ui.NewDatabase(Seed)
         Dim messages As List(Of String) = Ui.AnswerMessages(DialogResult.OK)
